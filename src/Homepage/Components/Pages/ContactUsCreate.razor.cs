@@ -1,0 +1,70 @@
+using HomePage.Models;
+using HomePage.Services;
+using Microsoft.AspNetCore.Components;
+using MudBlazor;
+
+namespace HomePage.Components.Pages
+{
+    public partial class ContactUsCreate
+    {
+        [Inject]
+        private IContactUsService? _contactUsService { get; set; }
+
+        [Inject]
+        private NavigationManager? _navigationManager { get; set; }
+
+        [Inject]
+        private ISnackbar _snackbar { get; set; }
+        public string? FullName { get; set; }
+        public string? EmailAddress { get; set; }
+        public string? PhoneNumber { get; set; }
+        public string? MethodToContact { get; set; }
+        public string? DateToContact { get; set; }
+        public string? ContactReason { get; set; }
+        public string? OtherDescription { get; set; }
+        public DateTime? DateToContactSent { get; set; }
+
+        public bool IsDateToContactSent = false;
+        protected override void OnInitialized()
+        {
+            DateTime dateToday = DateTime.Today;
+            DateToContactSent = dateToday;
+        }
+        private async Task SaveContactUsAsync()
+        {
+            _snackbar.Clear();
+            if (IsDateToContactSent == true)
+            {
+                DateToContact = DateToContactSent?.ToString("M/d/yyyy");
+            }
+            ContactUsSendModel model = new ContactUsSendModel()
+            {
+                FullName = FullName?.Trim(),
+                StudentName = FullName?.Trim(),
+                EmailAddress = EmailAddress?.Trim(),
+                PhoneNumber = PhoneNumber?.Trim(),
+                MethodToContact = MethodToContact?.Trim(),
+                DateToContact = DateToContact?.Trim(),
+                ContactReason = ContactReason?.Trim(),
+                OtherDescription = OtherDescription?.Trim()
+            };
+            await _contactUsService.SendContactUsAsync(model);
+            _snackbar.Add("Contact details have been sent to Brightwater Studio Office", Severity.Success);
+            await Task.Delay(5000);
+            _navigationManager.NavigateTo("/", true);
+        }
+
+        private void OnDateToContactSentChanged(bool value)
+        {
+            IsDateToContactSent = value;
+            if (IsDateToContactSent == true)
+            {
+                DateToContact = DateToContactSent?.ToString("M/d/yyyy");
+            }
+            else
+            {
+                DateToContact = null;
+            }
+        }
+    }
+}

@@ -1,0 +1,15 @@
+using HomePage.Models;
+
+namespace HomePage.Repositories
+{
+    public interface IBlogRepository
+    {
+        Task<List<Blog>> BlogIndex();
+
+        //<Second BlogDetails>
+        Task<Blog?> BlogDetails(int id);
+        Task<string> GetNextBlogId();
+        void BlogCreate(Blog blogPost);
+        Task<string> IsCorrectPassword(string password);
+    }
+}

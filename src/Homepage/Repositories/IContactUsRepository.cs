@@ -1,0 +1,9 @@
+using HomePage.Models;
+
+namespace HomePage.Repositories
+{
+    public interface IContactUsRepository
+    {
+        ContactUs ContactUsCreate(ContactUs _ContactUs);
+    }
+}

@@ -1,0 +1,56 @@
+Imports System.Data.OleDb
+
+Namespace Homepage
+Public Class RestaurantSearchForm
+    Dim dr As OleDbDataReader
+    Dim cmd As New OleDbCommand
+    Dim gSQL As String
+    Private Sub RestaurantSearchForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        connectdatabase()
+    End Sub
+
+    Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs)
+        Dim dt As New DataTable
+        gSQL = "select * from Foods_Train where Food_name Like ?"
+        With cmd
+            .CommandType = CommandType.Text
+            .CommandText = gSQL
+            ' The command is shared between calls, so old parameters must be cleared or they pile
+            ' up.
+            .Parameters.Clear()
+            ' OLE DB binds by position to the ?, so the name is ignored; "pad" becomes "%pad%" for
+            ' a substring match.
+            .Parameters.AddWithValue("@Food_name", "%" & txtSearch.Text & "%")
+            .Connection = DatabaseModule.Connection
+            dr = .ExecuteReader
+            ' When nothing matches, the grid keeps its earlier rows.
+            If dr.HasRows Then
+                dt.Load(dr)
+                dgvProducts.DataSource = dt
+            End If
+            dr.Close()
+        End With
+    End Sub
+
+    Private Sub dgvProducts_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvProducts.CellMouseDoubleClick
+        ' Header clicks give RowIndex -1.
+        If e.RowIndex >= 0 Then
+            ' Cell indexes follow the column order of select *, so changing Foods_Train columns
+            ' shifts these fields.
+            Food.foodNo.Text = dgvProducts.Rows(e.RowIndex).Cells(0).Value
+            Food.foodname.Text = dgvProducts.Rows(e.RowIndex).Cells(1).Value
+            Food.cboTR.SelectedValue = dgvProducts.Rows(e.RowIndex).Cells(2).Value
+            Food.cboTF.SelectedValue = dgvProducts.Rows(e.RowIndex).Cells(3).Value
+            Food.foodprice.Text = dgvProducts.Rows(e.RowIndex).Cells(4).Value
+            Food.foodCT.Text = dgvProducts.Rows(e.RowIndex).Cells(5).Value
+            Food.foodamper.Text = dgvProducts.Rows(e.RowIndex).Cells(6).Value
+            Food.foodad.Text = dgvProducts.Rows(e.RowIndex).Cells(7).Value
+            Food.foodtel.Text = dgvProducts.Rows(e.RowIndex).Cells(8).Value
+            Food.foodemail.Text = dgvProducts.Rows(e.RowIndex).Cells(9).Value
+            Food.foodcont.Text = dgvProducts.Rows(e.RowIndex).Cells(10).Value
+            Food.foodcontt.Text = dgvProducts.Rows(e.RowIndex).Cells(11).Value
+            Me.Close()
+        End If
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,15 @@
+using HomePage.Models;
+
+namespace HomePage.Services
+{
+    public interface IBlogService
+    {
+        Task<IEnumerable<Blog>> BlogIndex();
+
+        //<Second BlogDetails>
+        Task<Blog> BlogDetails(int id);
+        Task<Blog?> BlogCreate(Blog _Blog);
+        Task<string> GetNextBlogId();
+        Task<string> IsCorrectPassword(string password);
+    }
+}

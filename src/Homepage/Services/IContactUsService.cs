@@ -1,0 +1,10 @@
+using HomePage.Models;
+
+namespace HomePage.Services
+{
+    public interface IContactUsService
+    {
+        Task<ReceiverEmail?> SendContectUsEmail (ReceiverEmail _ReceiverEmail);
+        Task<HttpResponseMessage> ValidateEmailOtp(ContactUs _ContactUs);
+    }
+}
