@@ -4,7 +4,7 @@ Namespace Homepage
 ''' </summary>
 Public Class DTbase
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        wel.Show()
+        HomeMenuForm.Show()
         ' Hide rather than Close keeps this form from being disposed, so it can be shown again.
         Me.Hide()
     End Sub

@@ -71,7 +71,7 @@ Public Class EmployeeSearchForm2
             Exit Sub
         End If
         ' Cells 0 and 1 follow the SELECT order, Employee_ID then Employee_name.
-        Leavee.tEno.Text = EmployeeGrid.Rows(e.RowIndex).Cells(0).Value
+        Leavee.EmployeeIdTextBox.Text = EmployeeGrid.Rows(e.RowIndex).Cells(0).Value
         Leavee.tEname.Text = EmployeeGrid.Rows(e.RowIndex).Cells(1).Value
 
         Me.Close()

@@ -288,7 +288,7 @@ Public Class Food
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        _1.Show()
+        RestaurantSearchForm.Show()
     End Sub
 End Class
 End Namespace

@@ -168,7 +168,7 @@ Public Class Health
     End Sub
 
     Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
-        wel.Show()
+        HomeMenuForm.Show()
         Me.Hide()
     End Sub
 
@@ -193,7 +193,7 @@ Public Class Health
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        heaSr.Show()
+        HealthSearchForm.Show()
     End Sub
 End Class
 End Namespace

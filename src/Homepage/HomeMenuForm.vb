@@ -51,7 +51,7 @@ Public Class HomeMenuForm
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        Form1.Show()
+        frmPreview.Show()
         Me.Hide()
     End Sub
 

@@ -108,7 +108,7 @@ Public Class Leavee
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
-        wel.Show()
+        HomeMenuForm.Show()
         Me.Hide()
     End Sub
 
@@ -147,7 +147,7 @@ Public Class Leavee
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        leaSR.Show()
+        EmployeeSearchForm2.Show()
     End Sub
 End Class
 End Namespace
