@@ -128,8 +128,8 @@ Public Class Institution
 
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         Try
-            ' There is no column list, so the eight values must follow the table's column order.
-            gSQL = "Insert into Institution_Train Values ("
+            ' The column list names the eight columns the values fill; Ins_price keeps its default.
+            gSQL = "Insert into Institution_Train (Ins_ID,Ins_name,Ins_country,Ins_tel,Ins_email,Ins_address,Ins_contact,Ins_CTstatus) Values ("
             gSQL += "?,"
             gSQL += "?,"
             gSQL += "?,"

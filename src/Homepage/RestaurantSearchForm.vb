@@ -9,7 +9,7 @@ Public Class RestaurantSearchForm
         connectdatabase()
     End Sub
 
-    Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         Dim dt As New DataTable
         gSQL = "select * from Foods_Train where Food_name Like ?"
         With cmd

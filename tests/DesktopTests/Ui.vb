@@ -74,3 +74,33 @@ Public Module Ui
         End Using
     End Function
 End Module
+
+Public Module Screens
+    ''' <summary>Every text box of a screen but the given ones.</summary>
+    Public Function Boxes(screen As Control, ParamArray skip() As Control) As List(Of TextBoxBase)
+        Dim found As New List(Of TextBoxBase)
+        For Each child As Control In screen.Controls
+            If TypeOf child Is TextBoxBase AndAlso Not skip.Contains(child) Then found.Add(child)
+            found.AddRange(Boxes(child, skip))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Types each box's own name into it, so a field bound to the wrong column shows.</summary>
+    Public Sub FillWithNames(boxes As List(Of TextBoxBase))
+        boxes.ForEach(Sub(box) box.Text = box.Name)
+    End Sub
+
+    Public Sub AssertNames(boxes As List(Of TextBoxBase))
+        Assert.Equal(boxes.Select(Function(box) box.Name), boxes.Select(Function(box) box.Text))
+    End Sub
+
+    Public Sub DoubleClickRow(grid As DataGridView, row As Integer)
+        Dim args As New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
+    End Sub
+
+    Public Function Column(grid As DataGridView, index As Integer) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToList()
+    End Function
+End Module

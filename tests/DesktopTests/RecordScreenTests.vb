@@ -1,0 +1,234 @@
+Imports Homepage
+
+''' <summary>The record screens of DTbase, Leave and Welfare, run as the menu opens them.</summary>
+Public Class RecordScreenTests
+    Private Shared Function OpenFromDTbase(button As Func(Of DTbase, Button)) As Form
+        Dim menu = My.MyProject.Forms.DTbase
+        menu.Show()
+        Ui.Click(button(menu))
+        Return Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible AndAlso f IsNot menu)
+    End Function
+
+    <Fact>
+    Public Sub EmployeeAddSearchUpdateDelete()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button1), Employee)
+                Assert.Equal(3, screen.cbotypeem.Items.Count)
+                Assert.Equal(2, screen.cbotypesalary.Items.Count)
+                Assert.Equal("1", screen.emNo.Text)
+                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.emNo)
+                Screens.FillWithNames(boxes)
+                screen.cbotypeem.SelectedValue = "2"
+                screen.cboedu.SelectedValue = "3"
+                screen.cbotypesalary.SelectedValue = "2"
+                screen.cbotypeSd.SelectedValue = "1"
+                Ui.Click(screen.Button1)
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'EMP'"))
+
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox2)
+                Screens.AssertNames(boxes)
+                Assert.Equal({"2", "3", "2", "1"}, {screen.cbotypeem.SelectedValue, screen.cboedu.SelectedValue, screen.cbotypesalary.SelectedValue, screen.cbotypeSd.SelectedValue})
+
+                screen.emname.Text = "สมหญิง รักงาน"
+                Ui.Click(screen.Button3)
+                Assert.Equal("สมหญิง รักงาน", Ui.Query("Select Employee_name From Employeee Where Employee_ID = '1'"))
+
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.Button2)
+                Assert.Equal(0L, Ui.Query("Select Count(*) From Employeee"))
+                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว"}, Ui.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeWithAnIdThatExistsIsRefusedAndAnUnknownIdIsNotFound()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button1), Employee)
+                screen.emname.Text = "สมชาย"
+                Ui.Click(screen.Button1)
+                screen.emNo.Text = "1"
+                screen.emname.Text = "อีกคน"
+                Ui.Click(screen.Button1)
+                Assert.Equal("สมชาย", Ui.Query("Select Employee_name From Employeee Where Employee_ID = '1'"))
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'EMP'"))
+
+                screen.txtSearch.Text = "99"
+                Ui.Click(screen.PictureBox2)
+                Assert.Equal("", screen.emname.Text)
+                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "มีรหัสนี้แล้ว", "ไม่พบข้อมูลสินค้า"}, Ui.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InstitutionAddSearchUpdateDelete()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button2), Institution)
+                Assert.Equal("1", screen.AgencyIdTextBox.Text)
+                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.AgencyIdTextBox)
+                Screens.FillWithNames(boxes)
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'INS'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox1)
+                Screens.AssertNames(boxes)
+                screen.isnname.Text = "ศูนย์ฝึกอบรมใหม่"
+                Ui.Click(screen.PictureBox7)
+                Assert.Equal("ศูนย์ฝึกอบรมใหม่", Ui.Query("Select Ins_name From Institution_Train Where Ins_ID = '1'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox8)
+                Assert.Equal(0L, Ui.Query("Select Count(*) From Institution_Train"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox1)
+                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"}, Ui.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlaceAddSearchUpdateDelete()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button3), Place)
+                Assert.Equal("1", screen.pno.Text)
+                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.pno)
+                Screens.FillWithNames(boxes)
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'PLA'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox1)
+                Screens.AssertNames(boxes)
+                screen.pname.Text = "ห้องประชุมใหญ่"
+                Ui.Click(screen.PictureBox7)
+                Assert.Equal("ห้องประชุมใหญ่", Ui.Query("Select Place_name From Place_Train Where Place_ID = '1'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox8)
+                Assert.Equal(0L, Ui.Query("Select Count(*) From Place_Train"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NarratorAddSearchUpdateDelete()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button5), Narretor)
+                Assert.Equal("1", screen.IdBox.Text)
+                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.IdBox)
+                Screens.FillWithNames(boxes)
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'NAR'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox1)
+                Screens.AssertNames(boxes)
+                screen.narname.Text = "อาจารย์ใหม่"
+                Ui.Click(screen.PictureBox7)
+                Assert.Equal("อาจารย์ใหม่", Ui.Query("Select Nar_name From Narretor_Train Where Nar_ID = '1'"))
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox8)
+                Assert.Equal(0L, Ui.Query("Select Count(*) From Narretor_Train"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RestaurantAddSearchUpdateDeleteAndItsNameSearch()
+        Ui.Run(
+            Sub()
+                Dim screen = CType(OpenFromDTbase(Function(m) m.Button4), Food)
+                Assert.Equal(2, screen.cboTR.Items.Count)
+                Assert.Equal(3, screen.cboTF.Items.Count)
+                Assert.Equal("1", screen.foodNo.Text)
+                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.foodNo)
+                Screens.FillWithNames(boxes)
+                screen.cboTR.SelectedValue = "2"
+                screen.cboTF.SelectedValue = "3"
+                Ui.Click(screen.PictureBox2)
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'FOO'"))
+
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox1)
+                Screens.AssertNames(boxes)
+                Assert.Equal({"2", "3"}, {screen.cboTR.SelectedValue, screen.cboTF.SelectedValue})
+                screen.foodname.Text = "ครัวริมน้ำ"
+                Ui.Click(screen.PictureBox5)
+                Assert.Equal("ครัวริมน้ำ", Ui.Query("Select Food_name From Foods_Train Where Food_ID = '1'"))
+
+                Ui.Click(screen.Button1)
+                Dim search = My.MyProject.Forms.RestaurantSearchForm
+                search.txtSearch.Text = "ริมน้ำ"
+                Assert.Equal({"1"}, Screens.Column(search.dgvProducts, 0))
+                Screens.DoubleClickRow(search.dgvProducts, 0)
+                Screens.AssertNames(boxes.Where(Function(b) b IsNot screen.foodname).ToList())
+                Assert.Equal({"ครัวริมน้ำ", "1", "2", "3"}, {screen.foodname.Text, screen.foodNo.Text, screen.cboTR.SelectedValue, screen.cboTF.SelectedValue})
+
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox7)
+                Assert.Equal(0L, Ui.Query("Select Count(*) From Foods_Train"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeaveAddThenSearchByNameAndThePickerFillsTheEmployee()
+        Ui.Run(
+            Sub()
+                Ui.Query("Insert Into Employeee (Employee_ID, Employee_name, TypeEm_ID) Values ('7', 'สมศรี มีสุข', '1')")
+                Dim menu = My.MyProject.Forms.HomeMenuForm
+                Ui.Click(menu.Button3)
+                Dim screen = My.MyProject.Forms.Leavee
+                Assert.Equal(3, screen.LeaveTypeComboBox.Items.Count)
+                Assert.Equal("1", screen.LeaveNumberTextBox.Text)
+                Ui.Click(screen.Button1)
+                Dim picker = My.MyProject.Forms.EmployeeSearchForm2
+                Assert.Equal({"7"}, Screens.Column(picker.EmployeeGrid, 0))
+                Screens.DoubleClickRow(picker.EmployeeGrid, 0)
+                Assert.Equal({"7", "สมศรี มีสุข"}, {screen.EmployeeIdTextBox.Text, screen.tEname.Text})
+                screen.LeaveTypeComboBox.SelectedValue = "2"
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal("2", screen.LeaveNumberTextBox.Text)
+                Assert.Equal("2", Ui.Query("Select TypeLe_ID From Leave Where Leave_Id = '1' And Employee_ID = '7'"))
+
+                screen.txtSearch.Text = "สมศรี"
+                Ui.Click(screen.PictureBox4)
+                Assert.Empty(Screens.Column(screen.dgvLeave, 0))
+                screen.txtSearch.Text = "สมศรี มีสุข"
+                Ui.Click(screen.PictureBox4)
+                Assert.Equal({"1"}, Screens.Column(screen.dgvLeave, 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WelfareAddSearchAndEmployeeLookups()
+        Ui.Run(
+            Sub()
+                Ui.Query("Insert Into Employeee (Employee_ID, Employee_name, TypeEm_ID) Values ('7', 'สมศรี มีสุข', '1')")
+                Ui.Query("Insert Into Institution_Train (Ins_ID, Ins_name) Values ('3', 'โรงพยาบาลกลาง')")
+                Dim menu = My.MyProject.Forms.HomeMenuForm
+                Ui.Click(menu.Button8)
+                Dim screen = My.MyProject.Forms.Health
+                Assert.Equal(1, screen.cboN.Items.Count)
+                Assert.Equal("1", screen.hNo.Text)
+
+                screen.hEno.Text = "8"
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(Chr(13))})
+                Assert.Equal({"ไม่พบข้อมูลลูกค้า"}, Ui.Messages)
+                screen.hEno.Text = "7"
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(Chr(13))})
+                Assert.Equal("สมศรี มีสุข", screen.hEname.Text)
+
+                screen.cboN.SelectedValue = "3"
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal("3", Ui.Query("Select Ins_ID From health Where No = '1' And Employee_ID = '7'"))
+                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'HRF'"))
+
+                screen.txtSearch.Text = "ศรี"
+                Ui.Click(screen.PictureBox4)
+                Assert.Equal({"7"}, Screens.Column(screen.dgvhealth, 0))
+
+                Ui.Click(screen.Button1)
+                Dim picker = My.MyProject.Forms.HealthSearchForm
+                Screens.DoubleClickRow(picker.dgvem, 0)
+                Assert.Equal({"7", "สมศรี มีสุข"}, {screen.hEno.Text, screen.hEname.Text})
+            End Sub)
+    End Sub
+End Class
