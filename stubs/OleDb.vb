@@ -27,6 +27,8 @@ Namespace System.Data.OleDb
 
         Public Sub Open()
             Dim settings As New DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
+            ' A workbook (Extended Properties "Excel ...") is not a database: the stand-in reads none.
+            If settings.ContainsKey("Extended Properties") Then Return
             Sqlite = New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = settings("Data Source")}.ConnectionString)
             Sqlite.Open()
         End Sub

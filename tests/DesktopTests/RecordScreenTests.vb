@@ -231,4 +231,28 @@ Public Class RecordScreenTests
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.hEno.Text, screen.hEname.Text})
             End Sub)
     End Sub
+    <Fact>
+    Public Sub WelfareFileButtonPutsTheChosenPathInItsBox()
+        Ui.Run(
+            Sub()
+                Dim chosen = IO.Path.GetTempFileName() & ".xlsx"
+                IO.File.WriteAllBytes(chosen, {&H50, &H4B, 3, 4, 0, 0, 0, 0})
+                Dim picker As New Windows.Forms.Timer With {.Interval = 300}
+                AddHandler picker.Tick,
+                    Sub()
+                        Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                        If dialog Is Nothing Then Return
+                        picker.Stop()
+                        Dim controls = Screens.All(dialog)
+                        ' The file dialog's second box is its file name.
+                        controls.OfType(Of ComboBox).ElementAt(1).Text = chosen
+                        controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                    End Sub
+                picker.Start()
+                Ui.Click(My.MyProject.Forms.HomeMenuForm.Button8)
+                Dim screen = My.MyProject.Forms.Health
+                Ui.Click(screen.PictureBox1)
+                Assert.Equal(chosen, screen.hFiles.Text)
+            End Sub)
+    End Sub
 End Class

@@ -95,6 +95,15 @@ Public Module Screens
         Assert.Equal(boxes.Select(Function(box) box.Name), boxes.Select(Function(box) box.Text))
     End Sub
 
+    Public Function All(screen As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In screen.Controls
+            found.Add(child)
+            found.AddRange(All(child))
+        Next
+        Return found
+    End Function
+
     Public Sub DoubleClickRow(grid As DataGridView, row As Integer)
         Dim args As New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
         GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
