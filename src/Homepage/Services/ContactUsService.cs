@@ -1,4 +1,5 @@
 using HomePage.Models;
+using HomePage.Utilities;
 using Microsoft.AspNetCore.Components;
 using System.Net.Http.Headers;
 

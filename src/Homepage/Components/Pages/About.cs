@@ -40,7 +40,28 @@ namespace HomePage.Components.Pages
             "            </p></div>\r\n" +
             "        <div class=\"md:order-1\"><img src=\"ourmission.png\" alt=\"ERP Solutions\" class=\"rounded-lg shadow-lg image-size\"></div></section>\r\n" +
             "\r\n" +
-            "    <section class=\"mb-16\"><h2 class=\"text-2xl font-semibold mb-8 text-center text-gray-900\">Verticals</h2>\r\n" +
+            "    " + VerticalsMarkup + "\r\n" +
+            "\r\n" +
+            "\r\n" +
+            "    \r\n" +
+            "    <section><h2 class=\"text-2xl font-semibold mb-4 text-center\">Why Choose Contoso Systems?</h2>\r\n" +
+            "        <p class=\"leading-relaxed text-center\">\r\n" +
+            "            At Contoso Systems, we believe in creating value for our clients through our expertise and dedication. Our ERP\r\n" +
+            "            solutions are not just software; they are comprehensive tools designed to transform your business\r\n" +
+            "            operations. We prioritize your success and work closely with you to ensure that our solutions align with\r\n" +
+            "            your strategic goals.\r\n" +
+            "        </p>\r\n" +
+            "        <p class=\"leading-relaxed mt-4 text-center\">\r\n" +
+            "            Choose Contoso Systems for a seamless ERP experience that drives efficiency, supports growth, and helps your\r\n" +
+            "            business stay ahead in today's competitive landscape. Let us be your partner in building a smarter, more\r\n" +
+            "            productive future.\r\n" +
+            "        </p></section></div>\r\n" +
+            "\r\n";
+        /// <summary>
+        /// The Verticals section. The home page shows it too, through Features.
+        /// </summary>
+        internal const string VerticalsMarkup =
+            "<section class=\"mb-16\"><h2 class=\"text-2xl font-semibold mb-8 text-center text-gray-900\">Verticals</h2>\r\n" +
             "    <div class=\"grid gap-8 sm:grid-cols-2 lg:grid-cols-2\"><div class=\"group relative h-full flex flex-col\"><div class=\"relative flex flex-col h-full overflow-hidden rounded-2xl border border-gray-100 bg-white p-8 shadow-lg transition duration-300 hover:-translate-y-1 hover:shadow-xl\"><div class=\"mb-6 inline-flex h-14 w-14 items-center justify-center rounded-xl bg-gradient-to-br from-blue-500 to-blue-600\"><i class=\"bi bi-gear text-xl text-white\"></i></div>\r\n" +
             "                <h3 class=\"mb-2 text-2xl font-bold text-gray-900\">Symphony</h3>\r\n" +
             "                <p class=\"mb-2 text-md font-medium text-blue-600\">for Manufacturing Organizations</p>\r\n" +
@@ -80,23 +101,7 @@ namespace HomePage.Components.Pages
             "                    stay competitive in the market.</p>\r\n" +
             "                <div class=\"mt-auto\"><a class=\"group inline-flex items-center justify-center rounded-md bg-yellow-600 px-6 py-2 text-sm font-semibold text-white hover:bg-yellow-700 transition no-underline\">\r\n" +
             "                        Coming Soon\r\n" +
-            "</a></div></div></div></div></section>\r\n" +
-            "\r\n" +
-            "\r\n" +
-            "    \r\n" +
-            "    <section><h2 class=\"text-2xl font-semibold mb-4 text-center\">Why Choose Contoso Systems?</h2>\r\n" +
-            "        <p class=\"leading-relaxed text-center\">\r\n" +
-            "            At Contoso Systems, we believe in creating value for our clients through our expertise and dedication. Our ERP\r\n" +
-            "            solutions are not just software; they are comprehensive tools designed to transform your business\r\n" +
-            "            operations. We prioritize your success and work closely with you to ensure that our solutions align with\r\n" +
-            "            your strategic goals.\r\n" +
-            "        </p>\r\n" +
-            "        <p class=\"leading-relaxed mt-4 text-center\">\r\n" +
-            "            Choose Contoso Systems for a seamless ERP experience that drives efficiency, supports growth, and helps your\r\n" +
-            "            business stay ahead in today's competitive landscape. Let us be your partner in building a smarter, more\r\n" +
-            "            productive future.\r\n" +
-            "        </p></section></div>\r\n" +
-            "\r\n";
+            "</a></div></div></div></div></section>";
 
         /// <summary>
         /// This renders as a plain style element, not scoped CSS, so its rules apply to the whole

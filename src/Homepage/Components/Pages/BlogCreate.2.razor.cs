@@ -5,7 +5,7 @@ using MudBlazor;
 
 namespace HomePage.Components.Pages
 {
-    public partial class BlogCreate
+    public partial class BlogCreate_2
     {
         [Inject]
         private IBlogService _IBlogService { get; set; }

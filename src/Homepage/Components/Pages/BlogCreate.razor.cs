@@ -31,7 +31,7 @@ namespace HomePage.Components.Pages
         public DateTime? BlogDatePicker { get; set; }
         protected override async Task OnInitializedAsync()
         {
-            BlogId = await _BlogService.GetNextBlogIdAsync();
+            BlogId = await _BlogService.GetNextBlogId();
             Image = "img/blog/" + BlogId + ".jpg";
             BlogDatePicker = DateTime.Today;
         }

@@ -37,18 +37,16 @@ namespace HomePage.Components.Pages
             {
                 DateToContact = DateToContactSent?.ToString("M/d/yyyy");
             }
-            ContactUsSendModel model = new ContactUsSendModel()
+            ReceiverEmail model = new ReceiverEmail()
             {
-                FullName = FullName?.Trim(),
-                StudentName = FullName?.Trim(),
-                EmailAddress = EmailAddress?.Trim(),
-                PhoneNumber = PhoneNumber?.Trim(),
-                MethodToContact = MethodToContact?.Trim(),
-                DateToContact = DateToContact?.Trim(),
-                ContactReason = ContactReason?.Trim(),
-                OtherDescription = OtherDescription?.Trim()
+                email1 = "info@northwind.example",
+                emailsubject = "Contact us: " + FullName?.Trim(),
+                emailmessage = "Full name: " + FullName?.Trim() + "<br>Email address: " + EmailAddress?.Trim()
+                    + "<br>Phone number: " + PhoneNumber?.Trim() + "<br>Preferred method to contact: " + MethodToContact?.Trim()
+                    + "<br>Date to contact: " + DateToContact?.Trim() + "<br>Reason for contact: " + ContactReason?.Trim()
+                    + "<br>How they heard about us: " + OtherDescription?.Trim()
             };
-            await _contactUsService.SendContactUsAsync(model);
+            await _contactUsService.SendContectUsEmail(model);
             _snackbar.Add("Contact details have been sent to Brightwater Studio Office", Severity.Success);
             await Task.Delay(5000);
             _navigationManager.NavigateTo("/", true);
