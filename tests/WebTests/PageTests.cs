@@ -1,0 +1,33 @@
+[Collection("site")]
+public class PageTests(Site site)
+{
+    [Fact]
+    public async Task HomeRendersItsSectionsWithTheFeaturesTarget()
+    {
+        var html = await site.Http.GetStringAsync("/");
+        Assert.Contains("id=\"hero\"", html);
+        Assert.Contains("<section id=\"features\"", html);
+        foreach (var vertical in new[] { "Symphony", "Synergy", "Fusion", "Quantum", "Why Choose Us", "About Northwind Suite" })
+        {
+            Assert.Contains(vertical, html);
+        }
+    }
+
+    [Theory]
+    [InlineData("/aboutus", "About Us")]
+    [InlineData("/symphony", "Symphony")]
+    [InlineData("/synergy", "Synergy")]
+    [InlineData("/why-choose-us", "Why Choose Us")]
+    [InlineData("/privacy", "Privacy Policy for Northwind Suite")]
+    [InlineData("/cookies", "Cookie Policy")]
+    [InlineData("/credits", "Credits")]
+    [InlineData("/sitemap", "Sitemap")]
+    [InlineData("/blogcreate", "Create Blog Post")]
+    [InlineData("/createblog", "Blog Create")]
+    public async Task EachRoutedPageRendersItsHeading(string route, string heading)
+    {
+        var html = await site.Http.GetStringAsync(route);
+        Assert.Matches("<h[1-4][^>]*>" + heading, html);
+        Assert.Contains("Northwind Suite", html);
+    }
+}

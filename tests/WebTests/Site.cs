@@ -1,0 +1,79 @@
+using System.Diagnostics;
+using System.Net;
+using System.Net.Sockets;
+using Microsoft.Data.Sqlite;
+
+/// <summary>
+/// The web program started as its README starts it, on loopback, with a content root and a
+/// database of its own in a temporary folder.
+/// </summary>
+public sealed class Site : IDisposable
+{
+    public readonly string Root = Directory.CreateTempSubdirectory("site").FullName;
+    public readonly string Address;
+    public readonly string Database;
+    public readonly HttpClient Http;
+    private readonly Process _process;
+
+    public Site()
+    {
+        var build = AppContext.BaseDirectory.Replace(Path.Combine("tests", "WebTests"), Path.Combine("src", "Homepage"));
+        Directory.CreateDirectory(Path.Combine(Root, "wwwroot"));
+        Database = "Data Source=" + Path.Combine(Root, "blog.db");
+        using (var db = new SqliteConnection(Database))
+        {
+            db.Open();
+            using var create = db.CreateCommand();
+            create.CommandText = File.ReadAllText(Path.Combine(build, "Database", "blog.sql"));
+            create.ExecuteNonQuery();
+        }
+        var listener = new TcpListener(IPAddress.Loopback, 0);
+        listener.Start();
+        Address = $"http://127.0.0.1:{((IPEndPoint)listener.LocalEndpoint).Port}/";
+        listener.Stop();
+        var start = new ProcessStartInfo("dotnet", [Path.Combine(build, "HomePage.dll"), "--urls", Address, "--environment", "Development", "--contentRoot", Root])
+        {
+            WorkingDirectory = Root,
+            RedirectStandardOutput = true,
+            RedirectStandardError = true,
+        };
+        start.Environment["ConnectionStrings__SQLiteConnection"] = Database;
+        start.Environment["ApiBaseAddress"] = Address;
+        _process = Process.Start(start)!;
+        _process.BeginOutputReadLine();
+        _process.BeginErrorReadLine();
+        Http = new HttpClient { BaseAddress = new Uri(Address) };
+        for (var tries = 0; ; tries++)
+        {
+            try
+            {
+                Http.GetAsync("/").Result.EnsureSuccessStatusCode();
+                break;
+            }
+            catch when (tries < 120)
+            {
+                Thread.Sleep(250);
+            }
+        }
+    }
+
+    public void Sql(string sql)
+    {
+        using var db = new SqliteConnection(Database);
+        db.Open();
+        using var command = db.CreateCommand();
+        command.CommandText = sql;
+        command.ExecuteNonQuery();
+    }
+
+    public void Dispose()
+    {
+        _process.Kill(true);
+        _process.WaitForExit();
+    }
+}
+
+[CollectionDefinition("site")]
+public class SiteCollection : ICollectionFixture<Site>
+{
+}
