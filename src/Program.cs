@@ -15,7 +15,8 @@ class Program
         builder.Services.AddRazorComponents()
             .AddInteractiveServerComponents();
 
-        builder.Services.AddControllers();
+        // A missing post is answered as JSON null, which BlogService reads as an empty Blog.
+        builder.Services.AddControllers(options => options.OutputFormatters.RemoveType<Microsoft.AspNetCore.Mvc.Formatters.HttpNoContentOutputFormatter>());
 
         builder.Services.AddMudServices(config =>
         {

@@ -1,5 +1,4 @@
-[Collection("site")]
-public class PageTests(Site site)
+public class PageTests(Site site) : IClassFixture<Site>
 {
     [Fact]
     public async Task HomeRendersItsSectionsWithTheFeaturesTarget()

@@ -7,7 +7,7 @@ using Microsoft.Data.Sqlite;
 /// The web program started as its README starts it, on loopback, with a content root and a
 /// database of its own in a temporary folder.
 /// </summary>
-public sealed class Site : IDisposable
+public class Site : IDisposable
 {
     public readonly string Root = Directory.CreateTempSubdirectory("site").FullName;
     public readonly string Address;
@@ -73,7 +73,3 @@ public sealed class Site : IDisposable
     }
 }
 
-[CollectionDefinition("site")]
-public class SiteCollection : ICollectionFixture<Site>
-{
-}
