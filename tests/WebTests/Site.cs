@@ -15,10 +15,20 @@ public class Site : IDisposable
     public readonly HttpClient Http;
     private readonly Process _process;
 
-    public Site()
+    public Site() : this(settings: true)
+    {
+    }
+
+    /// <param name="settings">Whether the root gets the program's own appsettings.json (EmailOptions among them).</param>
+    protected Site(bool settings)
     {
         var build = AppContext.BaseDirectory.Replace(Path.Combine("tests", "WebTests"), Path.Combine("src", "Homepage"));
+        var source = Path.GetFullPath(Path.Combine(build, "..", "..", ".."));
         Directory.CreateDirectory(Path.Combine(Root, "wwwroot"));
+        if (settings)
+        {
+            File.Copy(Path.Combine(source, "appsettings.json"), Path.Combine(Root, "appsettings.json"));
+        }
         Database = "Data Source=" + Path.Combine(Root, "blog.db");
         using (var db = new SqliteConnection(Database))
         {
@@ -39,6 +49,7 @@ public class Site : IDisposable
         };
         start.Environment["ConnectionStrings__SQLiteConnection"] = Database;
         start.Environment["ApiBaseAddress"] = Address;
+        start.Environment["SSL_CERT_FILE"] = Path.Combine(source, "mail", "localhost.crt");
         _process = Process.Start(start)!;
         _process.BeginOutputReadLine();
         _process.BeginErrorReadLine();
@@ -73,3 +84,5 @@ public class Site : IDisposable
     }
 }
 
+
+public class SiteWithoutSettings() : Site(settings: false);
