@@ -1,5 +1,6 @@
 -- Schema and seed rows of the HR database (SQLite). The start command makes hr.db from this file
 -- when hr.db is absent. Columns stand in the order the screens' inserts bind them.
+-- Only the IDs whose screens answer a repeated ID ("already exists") are keys.
 CREATE TABLE RunDoc (DocNo TEXT PRIMARY KEY, RunNo INTEGER);
 INSERT INTO RunDoc VALUES ('EMP', 0), ('INS', 0), ('PLA', 0), ('FOO', 0), ('NAR', 0), ('LEA', 0), ('HRF', 0);
 
@@ -29,15 +30,15 @@ CREATE TABLE Employeee (Employee_ID TEXT PRIMARY KEY, Employee_name TEXT, Employ
 CREATE TABLE Institution_Train (Ins_ID TEXT PRIMARY KEY, Ins_name TEXT, Ins_country TEXT,
     Ins_tel TEXT, Ins_email TEXT, Ins_address TEXT, Ins_contact TEXT, Ins_CTstatus TEXT,
     Ins_price TEXT DEFAULT '0');
-CREATE TABLE Place_Train (Place_ID TEXT PRIMARY KEY, Place_name TEXT, Place_price TEXT,
+CREATE TABLE Place_Train (Place_ID TEXT, Place_name TEXT, Place_price TEXT,
     Place__qtyP TEXT, Place__qtyN TEXT, Place_country TEXT, Place_email TEXT, Place_tel TEXT,
     Place_address TEXT, Place_contact TEXT, Place_CTstatus TEXT);
-CREATE TABLE Foods_Train (Food_ID TEXT PRIMARY KEY, Food_name TEXT, TypeR_ID TEXT, TypeF_ID TEXT,
+CREATE TABLE Foods_Train (Food_ID TEXT, Food_name TEXT, TypeR_ID TEXT, TypeF_ID TEXT,
     Food_price TEXT, Food_country TEXT, Food_amper TEXT, Food_address TEXT, Food_tel TEXT,
     Food_email TEXT, Food_contact TEXT, Food_CTstatus TEXT);
-CREATE TABLE Narretor_Train (Nar_ID TEXT PRIMARY KEY, Nar_name TEXT, Nar_genius TEXT,
+CREATE TABLE Narretor_Train (Nar_ID TEXT, Nar_name TEXT, Nar_genius TEXT,
     Nar_Status TEXT, Nar_price TEXT, Nar_address TEXT, Nar_tel TEXT, Nar_email TEXT);
 CREATE TABLE Leave (Leave_Id TEXT PRIMARY KEY, Employee_ID TEXT, Employee_name TEXT,
     Leave_Date TEXT, TypeLe_ID TEXT);
-CREATE TABLE health (No TEXT PRIMARY KEY, Employee_ID TEXT, Employee_name TEXT, H_date TEXT,
+CREATE TABLE health (No TEXT, Employee_ID TEXT, Employee_name TEXT, H_date TEXT,
     Ins_ID TEXT, Files TEXT);
