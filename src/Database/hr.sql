@@ -1,6 +1,6 @@
 -- Schema and seed rows of the HR database (SQLite). The start command makes hr.db from this file
 -- when hr.db is absent. Columns stand in the order the screens' inserts bind them.
--- Only the IDs whose screens answer a repeated ID ("already exists") are keys.
+-- Employee and institution IDs are keys: their screens answer a repeated ID ("already exists").
 CREATE TABLE RunDoc (DocNo TEXT PRIMARY KEY, RunNo INTEGER);
 INSERT INTO RunDoc VALUES ('EMP', 0), ('INS', 0), ('PLA', 0), ('FOO', 0), ('NAR', 0), ('LEA', 0), ('HRF', 0);
 
