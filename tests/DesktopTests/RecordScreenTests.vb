@@ -62,25 +62,37 @@ Public Class RecordScreenTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Adds record 1 with every box holding its own name, searches it back by ID, renames it and
+    ''' deletes it by the ID in the search box, checking the database after each step.
+    ''' </summary>
+    Private Shared Sub AddSearchUpdateDelete(screen As Form, idBox As TextBox, searchBox As TextBox, nameBox As TextBox,
+                                             add As Control, search As Control, update As Control, delete As Control,
+                                             docNo As String, table As String, idColumn As String, nameColumn As String)
+        Assert.Equal("1", idBox.Text)
+        Dim boxes = Screens.Boxes(screen, searchBox, idBox)
+        Screens.FillWithNames(boxes)
+        Ui.Click(add)
+        Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = '" & docNo & "'"))
+        searchBox.Text = "1"
+        Ui.Click(search)
+        Screens.AssertNames(boxes)
+        nameBox.Text = "ชื่อใหม่"
+        Ui.Click(update)
+        Assert.Equal("ชื่อใหม่", Ui.Query("Select " & nameColumn & " From " & table & " Where " & idColumn & " = '1'"))
+        searchBox.Text = "1"
+        Ui.Click(delete)
+        Assert.Equal(0L, Ui.Query("Select Count(*) From " & table))
+    End Sub
+
     <Fact>
     Public Sub InstitutionAddSearchUpdateDelete()
         Ui.Run(
             Sub()
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button2), Institution)
-                Assert.Equal("1", screen.AgencyIdTextBox.Text)
-                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.AgencyIdTextBox)
-                Screens.FillWithNames(boxes)
-                Ui.Click(screen.PictureBox6)
-                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'INS'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox1)
-                Screens.AssertNames(boxes)
-                screen.isnname.Text = "ศูนย์ฝึกอบรมใหม่"
-                Ui.Click(screen.PictureBox7)
-                Assert.Equal("ศูนย์ฝึกอบรมใหม่", Ui.Query("Select Ins_name From Institution_Train Where Ins_ID = '1'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox8)
-                Assert.Equal(0L, Ui.Query("Select Count(*) From Institution_Train"))
+                AddSearchUpdateDelete(screen, screen.AgencyIdTextBox, screen.txtSearch, screen.isnname,
+                                      screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
+                                      "INS", "Institution_Train", "Ins_ID", "Ins_name")
                 screen.txtSearch.Text = "1"
                 Ui.Click(screen.PictureBox1)
                 Assert.Equal({"เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"}, Ui.Messages)
@@ -92,20 +104,9 @@ Public Class RecordScreenTests
         Ui.Run(
             Sub()
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button3), Place)
-                Assert.Equal("1", screen.pno.Text)
-                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.pno)
-                Screens.FillWithNames(boxes)
-                Ui.Click(screen.PictureBox6)
-                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'PLA'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox1)
-                Screens.AssertNames(boxes)
-                screen.pname.Text = "ห้องประชุมใหญ่"
-                Ui.Click(screen.PictureBox7)
-                Assert.Equal("ห้องประชุมใหญ่", Ui.Query("Select Place_name From Place_Train Where Place_ID = '1'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox8)
-                Assert.Equal(0L, Ui.Query("Select Count(*) From Place_Train"))
+                AddSearchUpdateDelete(screen, screen.pno, screen.txtSearch, screen.pname,
+                                      screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
+                                      "PLA", "Place_Train", "Place_ID", "Place_name")
             End Sub)
     End Sub
 
@@ -114,20 +115,9 @@ Public Class RecordScreenTests
         Ui.Run(
             Sub()
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button5), Narretor)
-                Assert.Equal("1", screen.IdBox.Text)
-                Dim boxes = Screens.Boxes(screen, screen.txtSearch, screen.IdBox)
-                Screens.FillWithNames(boxes)
-                Ui.Click(screen.PictureBox6)
-                Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'NAR'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox1)
-                Screens.AssertNames(boxes)
-                screen.narname.Text = "อาจารย์ใหม่"
-                Ui.Click(screen.PictureBox7)
-                Assert.Equal("อาจารย์ใหม่", Ui.Query("Select Nar_name From Narretor_Train Where Nar_ID = '1'"))
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox8)
-                Assert.Equal(0L, Ui.Query("Select Count(*) From Narretor_Train"))
+                AddSearchUpdateDelete(screen, screen.IdBox, screen.txtSearch, screen.narname,
+                                      screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
+                                      "NAR", "Narretor_Train", "Nar_ID", "Nar_name")
             End Sub)
     End Sub
 
