@@ -38,7 +38,7 @@ CREATE TABLE Foods_Train (Food_ID TEXT, Food_name TEXT, TypeR_ID TEXT, TypeF_ID 
     Food_email TEXT, Food_contact TEXT, Food_CTstatus TEXT);
 CREATE TABLE Narretor_Train (Nar_ID TEXT, Nar_name TEXT, Nar_genius TEXT,
     Nar_Status TEXT, Nar_price TEXT, Nar_address TEXT, Nar_tel TEXT, Nar_email TEXT);
-CREATE TABLE Leave (Leave_Id TEXT PRIMARY KEY, Employee_ID TEXT, Employee_name TEXT,
+CREATE TABLE Leave (Leave_Id TEXT, Employee_ID TEXT, Employee_name TEXT,
     Leave_Date TEXT, TypeLe_ID TEXT);
 CREATE TABLE health (No TEXT, Employee_ID TEXT, Employee_name TEXT, H_date TEXT,
     Ins_ID TEXT, Files TEXT);

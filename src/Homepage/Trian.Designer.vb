@@ -48,6 +48,7 @@ Partial Class Trian
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label1.Location = New System.Drawing.Point(120, 30)
         Me.Label1.Name = "Label1"
@@ -64,6 +65,7 @@ Partial Class Trian
         '
         'Label2
         '
+        Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label2.Location = New System.Drawing.Point(120, 70)
         Me.Label2.Name = "Label2"
@@ -80,6 +82,7 @@ Partial Class Trian
         '
         'Label3
         '
+        Me.Label3.AutoSize = True
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label3.Location = New System.Drawing.Point(120, 110)
         Me.Label3.Name = "Label3"
@@ -99,7 +102,7 @@ Partial Class Trian
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button1.Location = New System.Drawing.Point(520, 28)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 28)
+        Me.Button1.Size = New System.Drawing.Size(116, 34)
         Me.Button1.TabIndex = 7
         Me.Button1.Text = "ค้นหาพนักงาน"
         Me.Button1.UseVisualStyleBackColor = True
@@ -109,7 +112,7 @@ Partial Class Trian
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button2.Location = New System.Drawing.Point(250, 160)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(150, 32)
+        Me.Button2.Size = New System.Drawing.Size(150, 34)
         Me.Button2.TabIndex = 8
         Me.Button2.Text = "ค่าใช้จ่ายอบรม"
         Me.Button2.UseVisualStyleBackColor = True

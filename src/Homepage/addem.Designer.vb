@@ -47,6 +47,7 @@ Partial Class addem
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label1.Location = New System.Drawing.Point(20, 30)
         Me.Label1.Name = "Label1"
@@ -63,6 +64,7 @@ Partial Class addem
         '
         'Label2
         '
+        Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label2.Location = New System.Drawing.Point(390, 30)
         Me.Label2.Name = "Label2"
@@ -82,13 +84,14 @@ Partial Class addem
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button1.Location = New System.Drawing.Point(560, 28)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(70, 28)
+        Me.Button1.Size = New System.Drawing.Size(70, 34)
         Me.Button1.TabIndex = 4
         Me.Button1.Text = "ค้นหา"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label3
         '
+        Me.Label3.AutoSize = True
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label3.Location = New System.Drawing.Point(20, 70)
         Me.Label3.Name = "Label3"
@@ -105,6 +108,7 @@ Partial Class addem
         '
         'Label4
         '
+        Me.Label4.AutoSize = True
         Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label4.Location = New System.Drawing.Point(390, 70)
         Me.Label4.Name = "Label4"
@@ -124,13 +128,14 @@ Partial Class addem
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button2.Location = New System.Drawing.Point(560, 68)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(70, 28)
+        Me.Button2.Size = New System.Drawing.Size(70, 34)
         Me.Button2.TabIndex = 9
         Me.Button2.Text = "ค้นหา"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Label5
         '
+        Me.Label5.AutoSize = True
         Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label5.Location = New System.Drawing.Point(20, 110)
         Me.Label5.Name = "Label5"
@@ -147,6 +152,7 @@ Partial Class addem
         '
         'Label6
         '
+        Me.Label6.AutoSize = True
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label6.Location = New System.Drawing.Point(390, 110)
         Me.Label6.Name = "Label6"
@@ -166,13 +172,14 @@ Partial Class addem
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button3.Location = New System.Drawing.Point(560, 108)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(70, 28)
+        Me.Button3.Size = New System.Drawing.Size(70, 34)
         Me.Button3.TabIndex = 14
         Me.Button3.Text = "ค้นหา"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Label7
         '
+        Me.Label7.AutoSize = True
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label7.Location = New System.Drawing.Point(20, 150)
         Me.Label7.Name = "Label7"
@@ -189,6 +196,7 @@ Partial Class addem
         '
         'Label8
         '
+        Me.Label8.AutoSize = True
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label8.Location = New System.Drawing.Point(390, 150)
         Me.Label8.Name = "Label8"
@@ -208,7 +216,7 @@ Partial Class addem
         Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button4.Location = New System.Drawing.Point(560, 148)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(70, 28)
+        Me.Button4.Size = New System.Drawing.Size(70, 34)
         Me.Button4.TabIndex = 19
         Me.Button4.Text = "ค้นหา"
         Me.Button4.UseVisualStyleBackColor = True

@@ -45,6 +45,7 @@ Partial Class advance_payment
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label1.Location = New System.Drawing.Point(120, 30)
         Me.Label1.Name = "Label1"
@@ -61,6 +62,7 @@ Partial Class advance_payment
         '
         'Label2
         '
+        Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Label2.Location = New System.Drawing.Point(120, 70)
         Me.Label2.Name = "Label2"
@@ -80,7 +82,7 @@ Partial Class advance_payment
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Button1.Location = New System.Drawing.Point(520, 28)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 28)
+        Me.Button1.Size = New System.Drawing.Size(116, 34)
         Me.Button1.TabIndex = 5
         Me.Button1.Text = "ค้นหาพนักงาน"
         Me.Button1.UseVisualStyleBackColor = True

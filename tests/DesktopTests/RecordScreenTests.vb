@@ -159,10 +159,12 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
-    Public Sub LeaveAddThenSearchByNameAndThePickerFillsTheEmployee()
+    Public Sub LeaveAddUnderATakenNumberThenSearchByNameAndThePickerFillsTheEmployee()
         Ui.Run(
             Sub()
                 Ui.Query("Insert Into Employeee (Employee_ID, Employee_name, TypeEm_ID) Values ('7', 'สมศรี มีสุข', '1')")
+                ' Leave number 1 is taken already: the add stores a second record under it.
+                Ui.Query("Insert Into Leave (Leave_Id, Employee_ID) Values ('1', '9')")
                 Dim menu = My.MyProject.Forms.HomeMenuForm
                 Ui.Click(menu.Button3)
                 Dim screen = My.MyProject.Forms.Leavee
