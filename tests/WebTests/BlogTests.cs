@@ -91,7 +91,7 @@ public class BlogTests(Site site) : IClassFixture<Site>, IAsyncLifetime
         boxes[0].Change("Uploaded post");
         boxes[1].Change("With a picture");
         boxes[2].Change("<p>Picture post</p>");
-        form.FindAll("input:not([type=file]), textarea")[3].Change(password);
+        form.Find("input[type=password]").Change(password);
         return form;
     }
 
@@ -141,12 +141,12 @@ public class BlogTests(Site site) : IClassFixture<Site>, IAsyncLifetime
         var boxes = form.FindAll("input, textarea");
         boxes[0].Change("Typed post");
         boxes[1].Change("Typed sub-heading");
-        form.FindAll("input, textarea").Last().Change("wrong");
+        form.Find("input[type=password]").Change("wrong");
         form.Find("button.btn-primary").Click();
         form.WaitForAssertion(() => Assert.Contains(page.Services.GetRequiredService<ISnackbar>().ShownSnackbars, bar => bar.Message == "Incorrect edit password"));
         Assert.DoesNotContain("Typed post", await site.Http.GetStringAsync("api/blog/blogindex"));
 
-        form.FindAll("input, textarea").Last().Change("s3cret");
+        form.Find("input[type=password]").Change("s3cret");
         form.Find("button.btn-primary").Click();
         form.WaitForAssertion(() => Assert.Equal(page.Services.GetRequiredService<NavigationManager>().BaseUri, page.Services.GetRequiredService<NavigationManager>().Uri), TimeSpan.FromSeconds(10));
         Blog? stored = null;

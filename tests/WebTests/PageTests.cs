@@ -12,6 +12,18 @@ public class PageTests(Site site) : IClassFixture<Site>
         }
     }
 
+    [Fact]
+    public async Task HomeLoadsBootstrapItsIconsAndTailwind()
+    {
+        var html = await site.Http.GetStringAsync("/");
+        var files = System.Text.RegularExpressions.Regex.Matches(html, "(?:href|src)=\"(lib/[^\"]+)\"").Select(match => match.Groups[1].Value).ToList();
+        Assert.Equal(["lib/bootstrap/bootstrap.min.css", "lib/bootstrap-icons/bootstrap-icons.min.css", "lib/tailwindcss/tailwind.min.css", "lib/bootstrap/bootstrap.bundle.min.js"], files);
+        foreach (var file in files.Append("lib/bootstrap-icons/fonts/bootstrap-icons.woff2"))
+        {
+            (await site.Http.GetAsync(file)).EnsureSuccessStatusCode();
+        }
+    }
+
     [Theory]
     [InlineData("/aboutus", "About Us")]
     [InlineData("/symphony", "Symphony")]
