@@ -146,14 +146,12 @@ public class BlogTests(Site site) : IClassFixture<Site>, IAsyncLifetime
         form.WaitForAssertion(() => Assert.Contains(page.Services.GetRequiredService<ISnackbar>().ShownSnackbars, bar => bar.Message == "Incorrect edit password"));
         Assert.DoesNotContain("Typed post", await site.Http.GetStringAsync("api/blog/blogindex"));
 
+        Blog? stored = null;
+        page.Services.GetRequiredService<NavigationManager>().LocationChanged += (_, _) => stored = site.Http.GetFromJsonAsync<List<Blog>>("api/blog/blogindex").Result!.First();
         form.Find("input[type=password]").Change("s3cret");
         form.Find("button.btn-primary").Click();
-        form.WaitForAssertion(() => Assert.Equal(page.Services.GetRequiredService<NavigationManager>().BaseUri, page.Services.GetRequiredService<NavigationManager>().Uri), TimeSpan.FromSeconds(10));
-        Blog? stored = null;
-        for (var tries = 0; stored?.Heading != "Typed post" && tries < 40; tries++, await Task.Delay(250))
-        {
-            stored = (await site.Http.GetFromJsonAsync<List<Blog>>("api/blog/blogindex"))!.FirstOrDefault();
-        }
-        Assert.Equal((next, DateTime.Today.ToString("M/d/yyyy"), "Typed sub-heading"), (stored!.BlogId, stored.BlogDate, stored.SubHeading));
+        form.WaitForAssertion(() => Assert.NotNull(stored), TimeSpan.FromSeconds(10));
+        Assert.Equal(page.Services.GetRequiredService<NavigationManager>().BaseUri, page.Services.GetRequiredService<NavigationManager>().Uri);
+        Assert.Equal((next, DateTime.Today.ToString("M/d/yyyy"), "Typed post", "Typed sub-heading", next + ".jpg"), (stored!.BlogId, stored.BlogDate, stored.Heading, stored.SubHeading, stored.Image));
     }
 }

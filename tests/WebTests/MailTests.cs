@@ -89,7 +89,7 @@ public class MailTests(Site site, SiteWithoutSettings bare) : IClassFixture<Site
     }
 
     [Fact]
-    public async Task EmailApiMailsAllFiveAddressesOnce()
+    public async Task EmailApiMailsAllFiveAddressesOnceForThisMachineOnly()
     {
         var subject = "Five " + Guid.NewGuid();
         var answer = await (await site.Http.PostAsJsonAsync("api/email", new ReceiverEmail { email1 = "one@northwind.example", email2 = "two@northwind.example", email3 = "three@northwind.example", email4 = "a@x;b@y", emailsubject = subject, emailmessage = "<p>Hello</p>" }))
@@ -97,6 +97,8 @@ public class MailTests(Site site, SiteWithoutSettings bare) : IClassFixture<Site
         Assert.Equal(1, answer!.msgcode);
         var received = await Received(subject);
         Assert.Equal(["one@northwind.example", "two@northwind.example", "three@northwind.example", "a@x", "b@y"], received!.Value.Mail.GetProperty("to").EnumerateArray().Select(to => to.GetString()));
+        using var outside = new HttpClient { BaseAddress = new Uri(site.Outside) };
+        Assert.Equal(HttpStatusCode.Forbidden, (await outside.PostAsJsonAsync("api/email", new ReceiverEmail { email1 = "one@northwind.example", emailsubject = subject })).StatusCode);
     }
 
     [Fact]

@@ -1,16 +1,19 @@
 using System.Diagnostics;
 using System.Net;
+using System.Net.NetworkInformation;
 using System.Net.Sockets;
 using Microsoft.Data.Sqlite;
 
 /// <summary>
 /// The web program started as its README starts it, on loopback, with a content root and a
-/// database of its own in a temporary folder.
+/// database of its own in a temporary folder; it also listens on this machine's network address,
+/// where a caller from another machine comes in.
 /// </summary>
 public class Site : IDisposable
 {
     public readonly string Root = Directory.CreateTempSubdirectory("site").FullName;
     public readonly string Address;
+    public readonly string Outside;
     public readonly string Database;
     public readonly HttpClient Http;
     private readonly Process _process;
@@ -41,7 +44,10 @@ public class Site : IDisposable
         listener.Start();
         Address = $"http://127.0.0.1:{((IPEndPoint)listener.LocalEndpoint).Port}/";
         listener.Stop();
-        var start = new ProcessStartInfo("dotnet", [Path.Combine(build, "HomePage.dll"), "--urls", Address, "--environment", "Development", "--contentRoot", Root])
+        var network = NetworkInterface.GetAllNetworkInterfaces().Where(card => card.OperationalStatus == OperationalStatus.Up && card.NetworkInterfaceType != NetworkInterfaceType.Loopback)
+            .SelectMany(card => card.GetIPProperties().UnicastAddresses).First(unicast => unicast.Address.AddressFamily == AddressFamily.InterNetwork).Address;
+        Outside = $"http://{network}:{new Uri(Address).Port}/";
+        var start = new ProcessStartInfo("dotnet", [Path.Combine(build, "HomePage.dll"), "--urls", Address + ";" + Outside, "--environment", "Development", "--contentRoot", Root])
         {
             WorkingDirectory = Root,
             RedirectStandardOutput = true,

@@ -21,15 +21,20 @@ namespace HomePage.Controllers
         public ActionResult SendEmail(ReceiverEmail _ReceiverEmail)
         {
             string Senderdisplayname = "Brightline Systems Co."; 
+            // Only this machine may send: the site's own pages call the API through ApiBaseAddress.
+            if (!IPAddress.IsLoopback(HttpContext.Connection.RemoteIpAddress!))
+            {
+                return StatusCode(StatusCodes.Status403Forbidden);
+            }
             _ReceiverEmail.msgcode = 2;
             if (_senderInfo != null)
             {
-                SmtpClient smtpClient = new SmtpClient(_senderInfo.SmtpServerName, _senderInfo.PortName);
+                using SmtpClient smtpClient = new SmtpClient(_senderInfo.SmtpServerName, _senderInfo.PortName);
                 smtpClient.EnableSsl = true;
                 smtpClient.UseDefaultCredentials = false;
                 smtpClient.Credentials = new NetworkCredential(_senderInfo.UserName, _senderInfo.Password);
 
-                MailMessage mailMessage = new MailMessage
+                using MailMessage mailMessage = new MailMessage
                 {
                     From = new MailAddress(_senderInfo.MailFrom, Senderdisplayname)
                 };

@@ -23,7 +23,7 @@ namespace HomePage.Models
 
         [Required(ErrorMessage = "Mail From must be filled")]
         [StringLength(30, ErrorMessage = "Mail From must be less than 30 characters")]
-        [RegularExpression(@"^[a-z0-9._%+-]+@[a-z0-9.-]+\.[a-z]{2,4}$", ErrorMessage = "Please enter a valid E-mail address.")]
+        [RegularExpression(@"^[a-zA-Z0-9._%+-]+@[a-zA-Z0-9.-]+\.[a-zA-Z]{2,4}$", ErrorMessage = "Please enter a valid E-mail address.")]
         public string MailFrom { get; set; } = string.Empty;
     }
 

@@ -32,7 +32,7 @@ namespace HomePage.Components.Pages
         protected override async Task OnInitializedAsync()
         {
             BlogId = await _BlogService.GetNextBlogId();
-            Image = "img/blog/" + BlogId + ".jpg";
+            Image = BlogId + ".jpg";
             BlogDatePicker = DateTime.Today;
         }
         private async Task SaveBlogAsync()
@@ -52,7 +52,7 @@ namespace HomePage.Components.Pages
             blogPost.Body = Body?.Trim();
             blogPost.Footer = Footer?.Trim();
             blogPost.BlogId = BlogId;
-            _BlogService.BlogCreate(blogPost);
+            await _BlogService.BlogCreate(blogPost);
 
             _navigationManager.NavigateTo("/", true);
         }

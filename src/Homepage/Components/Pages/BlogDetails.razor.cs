@@ -6,7 +6,7 @@ using MudBlazor;
 
 namespace HomePage.Components.Pages;
 
-[Route("/blogdetails/{id}")]
+[Route("/blogdetails/{id:int}")]
 public class BlogDetails : ComponentBase
 {
     /// <summary>
@@ -21,7 +21,7 @@ public class BlogDetails : ComponentBase
     [Inject] IDialogService MudDialogService { get; set; }
 
     [Parameter]
-    public string id { get; set; } = string.Empty;
+    public int id { get; set; }
 
     /// <summary>
     /// Starts as an empty Blog so the first render, before loading finishes, has no null to
@@ -32,7 +32,7 @@ public class BlogDetails : ComponentBase
     protected override async Task OnParametersSetAsync()
     {
         // Runs on every parameter change, so moving between posts on this same route reloads the
-        // post; a non-numeric id makes Convert.ToInt32 throw.
+        // post; the route takes numeric ids only, so another id is not found.
         _blog = await _IBlogService.BlogDetails(Convert.ToInt32(id));
     }
 
