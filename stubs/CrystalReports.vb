@@ -13,6 +13,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Sub SetParameterValue(name As String, val As Object)
             ParameterValues(name) = val
         End Sub
+
+        Public Sub Close()
+            ParameterValues.Clear()
+        End Sub
     End Class
 End Namespace
 

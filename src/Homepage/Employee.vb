@@ -115,18 +115,18 @@ Public Class Employee
         Dim msg As MsgBoxResult = MessageBox.Show("ต้องการลบรายการหรือไม่", "ยืนยันการลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If msg = MsgBoxResult.Yes Then
             gSQL = "Delete From Employeee where Employee_ID  = ?"
+            Dim deleted As Integer
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = gSQL
                 .Connection = Connection
                 .Parameters.Clear()
-                ' The key comes from the search box, not emNo. Whatever the user typed there is
-                ' deleted, even if no record was loaded.
-                .Parameters.AddWithValue("@Employee_ID", txtSearch.Text)
-                .ExecuteNonQuery()
+                ' The key is the record shown in emNo, as for the update.
+                .Parameters.AddWithValue("@Employee_ID", emNo.Text)
+                deleted = .ExecuteNonQuery()
                 .Parameters.Clear()
             End With
-            MessageBox.Show("ลบรายการแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(If(deleted > 0, "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"), "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Cleartext()
         End If
     End Sub
@@ -178,15 +178,16 @@ Public Class Employee
             emdisease.Text = dr("Employee_disease").ToString
             cbotypeSd.SelectedValue = dr("TypeSd_ID").ToString
         Else
-            ' Cleartext also empties txtSearch and emNo, so the typed search text is lost.
+            ' Cleartext also empties txtSearch, so the typed search text is lost. The reader is closed
+            ' first, as Cleartext's GetDocNo runs a command on the same connection.
             MessageBox.Show("ไม่พบข้อมูลสินค้า")
+            dr.Close()
             Cleartext()
         End If
         dr.Close()
     End Sub
     ''' <summary>
-    ''' Resets every input, including emNo. After this, an insert has no new number until one is put
-    ''' back in emNo.
+    ''' Resets every input, then GetDocNo puts the next number in emNo for the next insert.
     ''' </summary>
     Private Sub Cleartext()
         txtSearch.Text = ""
@@ -221,6 +222,7 @@ Public Class Employee
         emnameWork.Text = ""
         emdisease.Text = ""
         cbotypeSd.SelectedValue = ""
+        GetDocNo()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -393,9 +395,8 @@ Public Class Employee
             UpdateDocNo()
             Cleartext()
         Catch ex As Exception
-            ' Every exception from the block lands here with this same message. In that case
-            ' UpdateDocNo has not run.
-            MessageBox.Show("มีรหัสนี้แล้ว", "เพิ่มขอ้มูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' Every exception from the block lands here; the error itself is shown under the message.
+            MessageBox.Show("มีรหัสนี้แล้ว" & vbCrLf & ex.Message, "เพิ่มขอ้มูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 End Class

@@ -62,11 +62,13 @@ Public Class EmployeeSearchForm
 
             dr = .ExecuteReader
 
-            ' When nothing matches, the grid keeps showing the rows from the previous query.
+            ' When nothing matches, the grid is bound to the empty table, so no earlier rows stay.
             If dr.HasRows Then
                 dt.Load(dr)
                 EmployeeGrid.DataSource = dt
                 Call SetGrid()
+            Else
+                EmployeeGrid.DataSource = dt
             End If
 
             dr.Close()

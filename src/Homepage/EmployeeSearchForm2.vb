@@ -56,12 +56,13 @@ Public Class EmployeeSearchForm2
             .Connection = DatabaseModule.Connection
             dr = .ExecuteReader
         End With
-        ' When nothing matches, the DataSource is left as it was, so the grid keeps showing the
-        ' previous result.
+        ' When nothing matches, the grid is bound to the empty table, so no earlier rows stay.
         If dr.HasRows Then
             dt.Load(dr)
             EmployeeGrid.DataSource = dt
             SetGrid()
+        Else
+            EmployeeGrid.DataSource = dt
         End If
         dr.Close()
     End Sub

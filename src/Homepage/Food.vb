@@ -55,6 +55,7 @@ Public Class Food
             .CommandType = CommandType.Text
             .CommandText = gSQL
             .Connection = Connection
+            .Parameters.Clear()
         End With
         dr = cmd.ExecuteReader
         dr.Read()
@@ -142,6 +143,7 @@ Public Class Food
             foodcontt.Text = dr("Food_CTstatus").ToString
         Else
             MessageBox.Show("ไม่พบข้อมูลสินค้า")
+            dr.Close()
             Cleartext()
         End If
         ' The shared reader is closed so the next command on cmd starts with no reader open.
@@ -202,6 +204,7 @@ Public Class Food
         foodemail.Text = ""
         foodcont.Text = ""
         foodcontt.Text = ""
+        GetDocNo()
     End Sub
     ''' <summary>
     ''' Same as Cleartext except that the search box is kept.
@@ -270,17 +273,17 @@ Public Class Food
 "ยืนยันการลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If i = vbYes Then
             gSQL = "Delete From Foods_Train where Food_ID  = ?"
+            Dim deleted As Integer
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = gSQL
                 .Connection = Connection
                 .Parameters.Clear()
-                ' The row deleted is the code typed in the search box, not the one shown in
-                ' foodNo.
-                .Parameters.AddWithValue("?", txtSearch.Text)
-                .ExecuteNonQuery()
+                ' The row deleted is the one shown in foodNo.
+                .Parameters.AddWithValue("?", foodNo.Text)
+                deleted = .ExecuteNonQuery()
             End With
-            MessageBox.Show("ลบรายการแล้ว",
+            MessageBox.Show(If(deleted > 0, "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"),
     "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             showdata()
             Cleartext()

@@ -65,6 +65,8 @@ Public Class FoodSearchForm
                 dt.Load(dr)
                 dgvem.DataSource = dt
                 Call SetGrid()
+            Else
+                dgvem.DataSource = dt
             End If
             dr.Close()
         End With

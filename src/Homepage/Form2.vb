@@ -61,11 +61,13 @@ Public Class Form2
             .Connection = Connection
             dr = .ExecuteReader()
 
-            ' When nothing matches, the grid keeps showing the previous results.
+            ' When nothing matches, the grid is bound to the empty table.
             If dr.HasRows Then
                 c.Load(dr)
                 dgvem.DataSource = c
                 SetGrid()
+            Else
+                dgvem.DataSource = c
             End If
             dr.Close()
         End With

@@ -34,6 +34,7 @@ Public Class Health
             .CommandType = CommandType.Text
             .CommandText = gSQL
             .Connection = Connection
+            .Parameters.Clear()
             dr = .ExecuteReader
         End With
         ' The reader is closed before leaving because the shared cmd and Connection are reused by
@@ -78,14 +79,15 @@ Public Class Health
             dr = .ExecuteReader
         End With
 
-        ' The grid is rebound only when rows are found, so a search with no match leaves the
-        ' previous results showing.
+        ' A search with no match binds the empty table, so no earlier rows stay.
         If dr.HasRows Then
             dt.Load(dr)
             dgvhealth.DataSource = dt
             ' Run after binding, since SetGrid indexes columns 0 to 3 in the SELECT order above.
             SetGrid()
 
+        Else
+            dgvhealth.DataSource = dt
         End If
         dr.Close()
     End Sub
@@ -122,7 +124,7 @@ Public Class Health
         Cleartext()
     End Sub
     ''' <summary>
-    ''' hNo is left as it is, so the displayed record number stays after a save.
+    ''' hNo is not emptied: GetDocNo puts the next record number in it.
     ''' </summary>
     Private Sub Cleartext()
         txtSearch.Text = ""
@@ -130,7 +132,7 @@ Public Class Health
         cboN.SelectedValue = ""
         hEname.Text = ""
         hFiles.Text = ""
-
+        GetDocNo()
     End Sub
     Private Sub SetGrid()
         ' Columns exist only once data is bound, so the headers are skipped while the grid is
@@ -186,8 +188,9 @@ Public Class Health
             ' The full path is stored as the result file reference.
             hFiles.Text = OPF.FileName
             Dim excelConnectionString As String = " Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & OPF.FileName & "; Extended Properties=""Excel 12.0 Xml; HDR=YES"";"
-            Dim excelConnection As New OleDbConnection(excelConnectionString)
-            excelConnection.Open()
+            Using excelConnection As New OleDbConnection(excelConnectionString)
+                excelConnection.Open()
+            End Using
 
         End If
     End Sub

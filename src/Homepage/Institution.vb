@@ -76,6 +76,7 @@ Public Class Institution
             isncontt.Text = dr.Item("Ins_CTstatus").ToString
         Else
             MessageBox.Show("ไม่พบข้อมูลสินค้า")
+            dr.Close()
             Call Cleartext()
             txtSearch.Text = ""
         End If
@@ -92,6 +93,7 @@ Public Class Institution
         isnad.Text = ""
         isncont.Text = ""
         isncontt.Text = ""
+        Call GetDocNo()
     End Sub
 
     ''' <summary>
@@ -120,6 +122,7 @@ Public Class Institution
             isncontt.Text = dr.Item("Ins_CTstatus").ToString
         Else
             MessageBox.Show("ไม่พบข้อมูลสินค้า")
+            dr.Close()
             Call Cleartext()
             txtSearch.Text = ""
         End If
@@ -161,9 +164,9 @@ Public Class Institution
             Call UpdateDocNo()
             Call Cleartext()
         Catch ex As Exception
-            ' Reached on any failure in the Try, including one from UpdateDocNo, yet the message
-            ' always names a duplicate ID.
-            MessageBox.Show("มีรหัสนี้แล้วไม่สามารถเพิ่มได้")
+            ' Reached on any failure in the Try, including one from UpdateDocNo; the error itself is
+            ' shown under the message.
+            MessageBox.Show("มีรหัสนี้แล้วไม่สามารถเพิ่มได้" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -173,20 +176,21 @@ Public Class Institution
         ' so the comparison holds.
         Response = MessageBox.Show("ต้องการลบรายการหรือไม่", "ยืนยันการลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If Response = MsgBoxResult.Yes Then
-            ' Deletes by the search box text, not by the shown ID field.
+            ' Deletes the agency shown in the ID field.
             gSQL = "Delete From Institution_Train where Ins_ID  = ?"
+            Dim deleted As Integer
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = gSQL
                 .Parameters.Clear()
-                .Parameters.AddWithValue("@Ins_ID", txtSearch.Text)
+                .Parameters.AddWithValue("@Ins_ID", AgencyIdTextBox.Text)
                 .Connection = Connection
-                .ExecuteNonQuery()
+                deleted = .ExecuteNonQuery()
             End With
-            MessageBox.Show("ลบรายการแล้ว", "ลบข้อมูล", MessageBoxButtons.OK,
+            MessageBox.Show(If(deleted > 0, "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"), "ลบข้อมูล", MessageBoxButtons.OK,
                             MessageBoxIcon.Information)
             Call Cleartext()
-            txtSearch.Text = " "
+            txtSearch.Text = ""
         End If
     End Sub
 

@@ -69,6 +69,8 @@ Public Class InstitutionSearchForm
                 dt.Load(dr)
                 dgvem.DataSource = dt
                 Call SetGrid()
+            Else
+                dgvem.DataSource = dt
             End If
             dr.Close()
         End With

@@ -65,6 +65,8 @@ Public Class LawSearchForm
                 dt.Load(dr)
                 dgvem.DataSource = dt
                 SetGrid()
+            Else
+                dgvem.DataSource = dt
             End If
 
             ' The reader must close before the connection runs another query.

@@ -86,11 +86,13 @@ Public Class Leavee
             .Parameters.AddWithValue("@EmployeeName", txtSearch.Text)
             dr = .ExecuteReader
         End With
-        ' With no matches the grid keeps showing the previous results.
+        ' With no matches the grid is bound to the empty table.
         If dr.HasRows Then
             dt.Load(dr)
             dgvLeave.DataSource = dt
             Call SetGrid()
+        Else
+            dgvLeave.DataSource = dt
         End If
         dr.Close()
     End Sub

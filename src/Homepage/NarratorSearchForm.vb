@@ -64,6 +64,8 @@ Public Class NarratorSearchForm
                 dt.Load(dr)
                 NarratorGrid.DataSource = dt
                 SetGrid()
+            Else
+                NarratorGrid.DataSource = dt
             End If
             dr.Close()
         End With

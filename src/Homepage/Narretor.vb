@@ -18,6 +18,7 @@ Public Class Narretor
             .CommandType = CommandType.Text
             .CommandText = gSQL
             .Connection = DatabaseModule.Connection
+            .Parameters.Clear()
             dr = .ExecuteReader
         End With
         dr.Read()
@@ -75,6 +76,7 @@ Public Class Narretor
 
         Else
             MessageBox.Show("ไม่พบข้อมูล")
+            dr.Close()
             Cleartext()
         End If
         ' The reader must be closed before the shared command and connection run anything else.
@@ -151,17 +153,17 @@ Public Class Narretor
         ans = MessageBox.Show("ต้องการลบรายการหรือไม่", "ยืนยันการลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If ans = MsgBoxResult.Yes Then
             gSQL = "Delete From Narretor_Train where Nar_ID  = ?"
+            Dim deleted As Integer
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = gSQL
                 .Connection = DatabaseModule.Connection
                 .Parameters.Clear()
-                ' The row removed is the one whose ID is in the search box, not the one shown in
-                ' IdBox.
-                .Parameters.AddWithValue("?", txtSearch.Text)
-                .ExecuteNonQuery()
+                ' The row removed is the one shown in IdBox.
+                .Parameters.AddWithValue("?", IdBox.Text)
+                deleted = .ExecuteNonQuery()
             End With
-            MessageBox.Show("ลบรายการแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(If(deleted > 0, "ลบรายการแล้ว", "ไม่พบข้อมูล"), "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Cleartext()
         Else
 
@@ -178,6 +180,7 @@ Public Class Narretor
         naradd.Text = ""
         nartel.Text = ""
         naremail.Text = ""
+        GetDocNo()
     End Sub
 
     Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click

@@ -109,6 +109,7 @@ Public Class Place
 
         Else
             MessageBox.Show("ไม่พบข้อมูล")
+            dr.Close()
             Call Cleartext()
         End If
         dr.Close()
@@ -163,6 +164,7 @@ Public Class Place
         padd.Text = ""
         pcont.Text = ""
         pcontt.Text = ""
+        Call GetDocNo()
 
     End Sub
 
@@ -212,20 +214,21 @@ Public Class Place
         ans = MessageBox.Show("ต้องการลบรายการหรือไม่", "ยืนยันการลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If ans = MsgBoxResult.Yes Then
 
-            ' The key comes from txtSearch, not pno, so the code must be in the search box.
+            ' The key is the venue shown in pno.
             gSQL = "Delete From Place_Train where Place_ID  = ?"
+            Dim deleted As Integer
 
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = gSQL
                 .Connection = DatabaseModule.Connection
                 .Parameters.Clear()
-                .Parameters.AddWithValue("@Place_ID", txtSearch.Text)
-                .ExecuteNonQuery()
+                .Parameters.AddWithValue("@Place_ID", pno.Text)
+                deleted = .ExecuteNonQuery()
                 .Parameters.Clear()
             End With
 
-            MessageBox.Show("ลบรายการแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(If(deleted > 0, "ลบรายการแล้ว", "ไม่พบข้อมูล"), "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Call Cleartext()
 
         End If

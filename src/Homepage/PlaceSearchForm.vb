@@ -67,6 +67,8 @@ Public Class PlaceSearchForm
                 dt.Load(dr)
                 PlaceGrid.DataSource = dt
                 SetGrid()
+            Else
+                PlaceGrid.DataSource = dt
             End If
             dr.Close()
         End With

@@ -23,9 +23,11 @@ Public Class RestaurantSearchForm
             .Parameters.AddWithValue("@Food_name", "%" & txtSearch.Text & "%")
             .Connection = DatabaseModule.Connection
             dr = .ExecuteReader
-            ' When nothing matches, the grid keeps its earlier rows.
+            ' When nothing matches, the grid is bound to the empty table.
             If dr.HasRows Then
                 dt.Load(dr)
+                dgvProducts.DataSource = dt
+            Else
                 dgvProducts.DataSource = dt
             End If
             dr.Close()

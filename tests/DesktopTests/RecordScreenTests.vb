@@ -25,6 +25,10 @@ Public Class RecordScreenTests
                 screen.cbotypeSd.SelectedValue = "1"
                 Ui.Click(screen.Button1)
                 Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'EMP'"))
+                Assert.Equal("2", screen.emNo.Text)
+                screen.emname.Text = "มานะ อดทน"
+                Ui.Click(screen.Button1)
+                Assert.Equal("มานะ อดทน", Ui.Query("Select Employee_name From Employeee Where Employee_ID = '2'"))
 
                 screen.txtSearch.Text = "1"
                 Ui.Click(screen.PictureBox2)
@@ -35,10 +39,14 @@ Public Class RecordScreenTests
                 Ui.Click(screen.Button3)
                 Assert.Equal("สมหญิง รักงาน", Ui.Query("Select Employee_name From Employeee Where Employee_ID = '1'"))
 
-                screen.txtSearch.Text = "1"
+                ' No record on screen: emNo holds the next number, and nothing is deleted.
                 Ui.Click(screen.Button2)
-                Assert.Equal(0L, Ui.Query("Select Count(*) From Employeee"))
-                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว"}, Ui.Messages)
+                screen.txtSearch.Text = "1"
+                Ui.Click(screen.PictureBox2)
+                screen.txtSearch.Text = "2"
+                Ui.Click(screen.Button2)
+                Assert.Equal("2", Ui.Query("Select Group_Concat(Employee_ID) From Employeee"))
+                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ไม่พบข้อมูลสินค้า", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว"}, Ui.Messages)
             End Sub)
     End Sub
 
@@ -57,32 +65,48 @@ Public Class RecordScreenTests
 
                 screen.txtSearch.Text = "99"
                 Ui.Click(screen.PictureBox2)
-                Assert.Equal("", screen.emname.Text)
-                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "มีรหัสนี้แล้ว", "ไม่พบข้อมูลสินค้า"}, Ui.Messages)
+                Assert.Equal({"", "2"}, {screen.emname.Text, screen.emNo.Text})
+                Assert.Equal(3, Ui.Messages.Count)
+                Assert.StartsWith("มีรหัสนี้แล้ว" & vbCrLf, Ui.Messages(1))
+                Assert.Contains("UNIQUE constraint failed", Ui.Messages(1))
+                Assert.Equal("ไม่พบข้อมูลสินค้า", Ui.Messages(2))
             End Sub)
     End Sub
 
     ''' <summary>
-    ''' Adds record 1 with every box holding its own name, searches it back by ID, renames it and
-    ''' deletes it by the ID in the search box, checking the database after each step.
+    ''' Adds record 1 with every box holding its own name and record 2 after it, searches 1 back by
+    ''' ID and renames it; a search that finds nothing leaves the next number, a delete with no
+    ''' record on screen deletes nothing, and a delete removes the record on screen whatever the
+    ''' search box holds. The database is checked after each step.
     ''' </summary>
     Private Shared Sub AddSearchUpdateDelete(screen As Form, idBox As TextBox, searchBox As TextBox, nameBox As TextBox,
                                              add As Control, search As Control, update As Control, delete As Control,
-                                             docNo As String, table As String, idColumn As String, nameColumn As String)
+                                             docNo As String, table As String, idColumn As String, nameColumn As String, notFound As String)
         Assert.Equal("1", idBox.Text)
         Dim boxes = Screens.Boxes(screen, searchBox, idBox)
         Screens.FillWithNames(boxes)
         Ui.Click(add)
-        Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = '" & docNo & "'"))
+        Assert.Equal("2", idBox.Text)
+        nameBox.Text = "ที่สอง"
+        Ui.Click(add)
+        Assert.Equal(2L, Ui.Query("Select RunNo From RunDoc Where DocNo = '" & docNo & "'"))
+        Assert.Equal("ที่สอง", Ui.Query("Select " & nameColumn & " From " & table & " Where " & idColumn & " = '2'"))
         searchBox.Text = "1"
         Ui.Click(search)
         Screens.AssertNames(boxes)
         nameBox.Text = "ชื่อใหม่"
         Ui.Click(update)
         Assert.Equal("ชื่อใหม่", Ui.Query("Select " & nameColumn & " From " & table & " Where " & idColumn & " = '1'"))
-        searchBox.Text = "1"
+        searchBox.Text = "99"
+        Ui.Click(search)
+        Assert.Equal("3", idBox.Text)
         Ui.Click(delete)
-        Assert.Equal(0L, Ui.Query("Select Count(*) From " & table))
+        searchBox.Text = "1"
+        Ui.Click(search)
+        searchBox.Text = "2"
+        Ui.Click(delete)
+        Assert.Equal("2", Ui.Query("Select Group_Concat(" & idColumn & ") From " & table))
+        Assert.Equal({"เพิ่มรายการใหม่แล้ว", "เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", notFound, "ต้องการลบรายการหรือไม่", notFound, "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว"}, Ui.Messages)
     End Sub
 
     <Fact>
@@ -92,10 +116,7 @@ Public Class RecordScreenTests
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button2), Institution)
                 AddSearchUpdateDelete(screen, screen.AgencyIdTextBox, screen.txtSearch, screen.isnname,
                                       screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
-                                      "INS", "Institution_Train", "Ins_ID", "Ins_name")
-                screen.txtSearch.Text = "1"
-                Ui.Click(screen.PictureBox1)
-                Assert.Equal({"เพิ่มรายการใหม่แล้ว", "แก้ไขรายการใหม่", "ต้องการลบรายการหรือไม่", "ลบรายการแล้ว", "ไม่พบข้อมูลสินค้า"}, Ui.Messages)
+                                      "INS", "Institution_Train", "Ins_ID", "Ins_name", "ไม่พบข้อมูลสินค้า")
             End Sub)
     End Sub
 
@@ -106,7 +127,7 @@ Public Class RecordScreenTests
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button3), Place)
                 AddSearchUpdateDelete(screen, screen.pno, screen.txtSearch, screen.pname,
                                       screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
-                                      "PLA", "Place_Train", "Place_ID", "Place_name")
+                                      "PLA", "Place_Train", "Place_ID", "Place_name", "ไม่พบข้อมูล")
             End Sub)
     End Sub
 
@@ -117,7 +138,7 @@ Public Class RecordScreenTests
                 Dim screen = CType(OpenFromDTbase(Function(m) m.Button5), Narretor)
                 AddSearchUpdateDelete(screen, screen.IdBox, screen.txtSearch, screen.narname,
                                       screen.PictureBox6, screen.PictureBox1, screen.PictureBox7, screen.PictureBox8,
-                                      "NAR", "Narretor_Train", "Nar_ID", "Nar_name")
+                                      "NAR", "Narretor_Train", "Nar_ID", "Nar_name", "ไม่พบข้อมูล")
             End Sub)
     End Sub
 
@@ -135,6 +156,10 @@ Public Class RecordScreenTests
                 screen.cboTF.SelectedValue = "3"
                 Ui.Click(screen.PictureBox2)
                 Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'FOO'"))
+                Assert.Equal("2", screen.foodNo.Text)
+                screen.foodname.Text = "ร้านที่สอง"
+                Ui.Click(screen.PictureBox2)
+                Assert.Equal("ร้านที่สอง", Ui.Query("Select Food_name From Foods_Train Where Food_ID = '2'"))
 
                 screen.txtSearch.Text = "1"
                 Ui.Click(screen.PictureBox1)
@@ -148,13 +173,17 @@ Public Class RecordScreenTests
                 Dim search = My.MyProject.Forms.RestaurantSearchForm
                 search.txtSearch.Text = "ริมน้ำ"
                 Assert.Equal({"1"}, Screens.Column(search.dgvProducts, 0))
+                search.txtSearch.Text = "ไม่มีร้านนี้"
+                Assert.Empty(Screens.Column(search.dgvProducts, 0))
+                search.txtSearch.Text = "ริมน้ำ"
                 Screens.DoubleClickRow(search.dgvProducts, 0)
                 Screens.AssertNames(boxes.Where(Function(b) b IsNot screen.foodname).ToList())
                 Assert.Equal({"ครัวริมน้ำ", "1", "2", "3"}, {screen.foodname.Text, screen.foodNo.Text, screen.cboTR.SelectedValue, screen.cboTF.SelectedValue})
 
-                screen.txtSearch.Text = "1"
+                ' The search box holds another code: the restaurant on screen is the one deleted.
+                screen.txtSearch.Text = "2"
                 Ui.Click(screen.PictureBox7)
-                Assert.Equal(0L, Ui.Query("Select Count(*) From Foods_Train"))
+                Assert.Equal("2", Ui.Query("Select Group_Concat(Food_ID) From Foods_Train"))
             End Sub)
     End Sub
 
@@ -173,6 +202,9 @@ Public Class RecordScreenTests
                 Ui.Click(screen.Button1)
                 Dim picker = My.MyProject.Forms.EmployeeSearchForm2
                 Assert.Equal({"7"}, Screens.Column(picker.EmployeeGrid, 0))
+                picker.txtSearch.Text = "ไม่มีใคร"
+                Assert.Empty(Screens.Column(picker.EmployeeGrid, 0))
+                picker.txtSearch.Text = "ศรี"
                 Screens.DoubleClickRow(picker.EmployeeGrid, 0)
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.EmployeeIdTextBox.Text, screen.tEname.Text})
                 screen.LeaveTypeComboBox.SelectedValue = "2"
@@ -180,12 +212,12 @@ Public Class RecordScreenTests
                 Assert.Equal("2", screen.LeaveNumberTextBox.Text)
                 Assert.Equal("2", Ui.Query("Select TypeLe_ID From Leave Where Leave_Id = '1' And Employee_ID = '7'"))
 
-                screen.txtSearch.Text = "สมศรี"
-                Ui.Click(screen.PictureBox4)
-                Assert.Empty(Screens.Column(screen.dgvLeave, 0))
                 screen.txtSearch.Text = "สมศรี มีสุข"
                 Ui.Click(screen.PictureBox4)
                 Assert.Equal({"1"}, Screens.Column(screen.dgvLeave, 0))
+                screen.txtSearch.Text = "สมศรี"
+                Ui.Click(screen.PictureBox4)
+                Assert.Empty(Screens.Column(screen.dgvLeave, 0))
             End Sub)
     End Sub
 
@@ -212,13 +244,23 @@ Public Class RecordScreenTests
                 Ui.Click(screen.PictureBox6)
                 Assert.Equal("3", Ui.Query("Select Ins_ID From health Where No = '1' And Employee_ID = '7'"))
                 Assert.Equal(1L, Ui.Query("Select RunNo From RunDoc Where DocNo = 'HRF'"))
+                Assert.Equal("2", screen.hNo.Text)
+                screen.hEno.Text = "8"
+                Ui.Click(screen.PictureBox6)
+                Assert.Equal("8", Ui.Query("Select Employee_ID From health Where No = '2'"))
 
                 screen.txtSearch.Text = "ศรี"
                 Ui.Click(screen.PictureBox4)
                 Assert.Equal({"7"}, Screens.Column(screen.dgvhealth, 0))
+                screen.txtSearch.Text = "ไม่มีใคร"
+                Ui.Click(screen.PictureBox4)
+                Assert.Empty(Screens.Column(screen.dgvhealth, 0))
 
                 Ui.Click(screen.Button1)
                 Dim picker = My.MyProject.Forms.HealthSearchForm
+                picker.txtSearch.Text = "ไม่มีใคร"
+                Assert.Empty(Screens.Column(picker.dgvem, 0))
+                picker.txtSearch.Text = "ศรี"
                 Screens.DoubleClickRow(picker.dgvem, 0)
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.hEno.Text, screen.hEname.Text})
             End Sub)
