@@ -6,15 +6,6 @@ Public Class PickerTests
         Ui.Query("Insert Into Employeee (Employee_ID, Employee_name, TypeEm_ID) Values ('7', 'สมศรี มีสุข', '1'), ('8', 'มานะ อดทน', '2')")
     End Sub
 
-    ''' <summary>A name that matches nothing empties the picker's grid; clearing the box lists every row again.</summary>
-    Private Shared Sub NoMatchEmptiesTheGrid(searchBox As TextBox, grid As DataGridView)
-        Dim all = Screens.Column(grid, 0)
-        searchBox.Text = "ไม่มีชื่อนี้"
-        Assert.Empty(Screens.Column(grid, 0))
-        searchBox.Text = ""
-        Assert.Equal(all, Screens.Column(grid, 0))
-    End Sub
-
     <Fact>
     Public Sub AdvancePaymentPickerListsFiltersAndFills()
         Ui.Run(
@@ -25,11 +16,9 @@ Public Class PickerTests
                 Ui.Click(screen.Button1)
                 Dim picker = My.MyProject.Forms.EmployeeSearchForm
                 Assert.Equal({"7", "8"}, Screens.Column(picker.EmployeeGrid, 0))
+                Screens.NoMatchEmptiesTheGrid(picker.txtSearch, picker.EmployeeGrid)
                 picker.txtSearch.Text = "มานะ"
                 Assert.Equal({"8"}, Screens.Column(picker.EmployeeGrid, 0))
-                picker.txtSearch.Text = "ไม่มีใคร"
-                Assert.Empty(Screens.Column(picker.EmployeeGrid, 0))
-                picker.txtSearch.Text = "มานะ"
                 Screens.DoubleClickRow(picker.EmployeeGrid, 0)
                 Assert.Equal({"8", "มานะ อดทน"}, {screen.eno.Text, screen.ename.Text})
                 Assert.False(picker.Visible)
@@ -55,23 +44,23 @@ Public Class PickerTests
                 Ui.Click(My.MyProject.Forms.HomeMenuForm.Button6)
                 Dim screen = My.MyProject.Forms.Trian
                 Ui.Click(screen.Button1)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.Form2.txtSearch, My.MyProject.Forms.Form2.dgvem)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.Form2.txtSearch, My.MyProject.Forms.Form2.dgvem)
                 Screens.DoubleClickRow(My.MyProject.Forms.Form2.dgvem, 1)
                 Assert.Equal({"8", "มานะ อดทน", "2"}, {screen.eno.Text, screen.ename.Text, screen.epanak.Text})
 
                 Ui.Click(screen.Button2)
                 Dim costs = My.MyProject.Forms.addem
                 Ui.Click(costs.Button1)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.InstitutionSearchForm.txtSearch, My.MyProject.Forms.InstitutionSearchForm.dgvem)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.InstitutionSearchForm.txtSearch, My.MyProject.Forms.InstitutionSearchForm.dgvem)
                 Screens.DoubleClickRow(My.MyProject.Forms.InstitutionSearchForm.dgvem, 0)
                 Ui.Click(costs.Button2)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.PlaceSearchForm.txtSearch, My.MyProject.Forms.PlaceSearchForm.PlaceGrid)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.PlaceSearchForm.txtSearch, My.MyProject.Forms.PlaceSearchForm.PlaceGrid)
                 Screens.DoubleClickRow(My.MyProject.Forms.PlaceSearchForm.PlaceGrid, 0)
                 Ui.Click(costs.Button3)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.FoodSearchForm.txtSearch, My.MyProject.Forms.FoodSearchForm.dgvem)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.FoodSearchForm.txtSearch, My.MyProject.Forms.FoodSearchForm.dgvem)
                 Screens.DoubleClickRow(My.MyProject.Forms.FoodSearchForm.dgvem, 0)
                 Ui.Click(costs.Button4)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.NarratorSearchForm.txtSearch, My.MyProject.Forms.NarratorSearchForm.NarratorGrid)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.NarratorSearchForm.txtSearch, My.MyProject.Forms.NarratorSearchForm.NarratorGrid)
                 Screens.DoubleClickRow(My.MyProject.Forms.NarratorSearchForm.NarratorGrid, 0)
                 Assert.Equal({"ศูนย์อบรมกลาง", "1500", "ห้องประชุม", "2000", "ครัวไทย", "300", "อาจารย์สมชาย", "5000"},
                              {costs.TextBox6.Text, costs.TextBox5.Text, costs.TextBox7.Text, costs.TextBox2.Text, costs.TextBox8.Text, costs.TextBox3.Text, costs.TextBox9.Text, costs.TextBox1.Text})
@@ -86,7 +75,7 @@ Public Class PickerTests
                 Ui.Click(My.MyProject.Forms.HomeMenuForm.Button7)
                 Dim screen = My.MyProject.Forms.Law
                 Ui.Click(screen.Button1)
-                NoMatchEmptiesTheGrid(My.MyProject.Forms.LawSearchForm.txtSearch, My.MyProject.Forms.LawSearchForm.dgvem)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.LawSearchForm.txtSearch, My.MyProject.Forms.LawSearchForm.dgvem)
                 Screens.DoubleClickRow(My.MyProject.Forms.LawSearchForm.dgvem, 0)
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.eno.Text, screen.ename.Text})
                 screen.Hide()

@@ -202,9 +202,7 @@ Public Class RecordScreenTests
                 Ui.Click(screen.Button1)
                 Dim picker = My.MyProject.Forms.EmployeeSearchForm2
                 Assert.Equal({"7"}, Screens.Column(picker.EmployeeGrid, 0))
-                picker.txtSearch.Text = "ไม่มีใคร"
-                Assert.Empty(Screens.Column(picker.EmployeeGrid, 0))
-                picker.txtSearch.Text = "ศรี"
+                Screens.NoMatchEmptiesTheGrid(picker.txtSearch, picker.EmployeeGrid)
                 Screens.DoubleClickRow(picker.EmployeeGrid, 0)
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.EmployeeIdTextBox.Text, screen.tEname.Text})
                 screen.LeaveTypeComboBox.SelectedValue = "2"
@@ -258,9 +256,7 @@ Public Class RecordScreenTests
 
                 Ui.Click(screen.Button1)
                 Dim picker = My.MyProject.Forms.HealthSearchForm
-                picker.txtSearch.Text = "ไม่มีใคร"
-                Assert.Empty(Screens.Column(picker.dgvem, 0))
-                picker.txtSearch.Text = "ศรี"
+                Screens.NoMatchEmptiesTheGrid(picker.txtSearch, picker.dgvem)
                 Screens.DoubleClickRow(picker.dgvem, 0)
                 Assert.Equal({"7", "สมศรี มีสุข"}, {screen.hEno.Text, screen.hEname.Text})
             End Sub)

@@ -109,6 +109,15 @@ Public Module Screens
         GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
     End Sub
 
+    ''' <summary>A name that matches nothing empties the picker's grid; clearing the box lists every row again.</summary>
+    Public Sub NoMatchEmptiesTheGrid(searchBox As TextBox, grid As DataGridView)
+        Dim all = Column(grid, 0)
+        searchBox.Text = "ไม่มีชื่อนี้"
+        Assert.Empty(Column(grid, 0))
+        searchBox.Text = ""
+        Assert.Equal(all, Column(grid, 0))
+    End Sub
+
     Public Function Column(grid As DataGridView, index As Integer) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToList()
     End Function
