@@ -149,7 +149,7 @@ Public Class Leavee
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        EmployeeSearchForm2.Show()
+        LeaveSearchForm.Show()
     End Sub
 End Class
 End Namespace

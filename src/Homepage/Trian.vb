@@ -1,7 +1,7 @@
 Namespace Homepage
 Public Class Trian
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Form2.Show()
+        TrainingSearchForm.Show()
     End Sub
 
     ''' <summary>

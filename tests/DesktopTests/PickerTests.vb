@@ -44,8 +44,8 @@ Public Class PickerTests
                 Ui.Click(My.MyProject.Forms.HomeMenuForm.Button6)
                 Dim screen = My.MyProject.Forms.Trian
                 Ui.Click(screen.Button1)
-                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.Form2.txtSearch, My.MyProject.Forms.Form2.dgvem)
-                Screens.DoubleClickRow(My.MyProject.Forms.Form2.dgvem, 1)
+                Screens.NoMatchEmptiesTheGrid(My.MyProject.Forms.TrainingSearchForm.txtSearch, My.MyProject.Forms.TrainingSearchForm.dgvem)
+                Screens.DoubleClickRow(My.MyProject.Forms.TrainingSearchForm.dgvem, 1)
                 Assert.Equal({"8", "มานะ อดทน", "2"}, {screen.eno.Text, screen.ename.Text, screen.epanak.Text})
 
                 Ui.Click(screen.Button2)

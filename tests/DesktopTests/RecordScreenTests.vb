@@ -200,7 +200,7 @@ Public Class RecordScreenTests
                 Assert.Equal(3, screen.LeaveTypeComboBox.Items.Count)
                 Assert.Equal("1", screen.LeaveNumberTextBox.Text)
                 Ui.Click(screen.Button1)
-                Dim picker = My.MyProject.Forms.EmployeeSearchForm2
+                Dim picker = My.MyProject.Forms.LeaveSearchForm
                 Assert.Equal({"7"}, Screens.Column(picker.EmployeeGrid, 0))
                 Screens.NoMatchEmptiesTheGrid(picker.txtSearch, picker.EmployeeGrid)
                 Screens.DoubleClickRow(picker.EmployeeGrid, 0)

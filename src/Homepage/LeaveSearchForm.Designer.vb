@@ -1,6 +1,6 @@
 Namespace Homepage
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class EmployeeSearchForm2
+Partial Class LeaveSearchForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -71,7 +71,7 @@ Partial Class EmployeeSearchForm2
         Me.PictureBox1.TabIndex = 134
         Me.PictureBox1.TabStop = False
         '
-        'EmployeeSearchForm2
+        'LeaveSearchForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -80,7 +80,7 @@ Partial Class EmployeeSearchForm2
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.EmployeeGrid)
         Me.Controls.Add(Me.txtSearch)
-        Me.Name = "EmployeeSearchForm2"
+        Me.Name = "LeaveSearchForm"
         Me.Text = "ค้นหาข้อมูลพนักงาน"
         CType(Me.EmployeeGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,10 +1,10 @@
 Imports System.Data.OleDb
 Namespace Homepage
-Public Class EmployeeSearchForm2
+Public Class LeaveSearchForm
     Dim dr As OleDbDataReader
     Dim cmd As New OleDbCommand
     Dim gSQL As String
-    Private Sub SleaSR_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub LeaveSearchForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         connectdatabase()
         SetGrid()
         Showdata()

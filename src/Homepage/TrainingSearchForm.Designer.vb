@@ -1,6 +1,6 @@
 Namespace Homepage
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form2
+Partial Class TrainingSearchForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -59,7 +59,7 @@ Partial Class Form2
         Me.txtSearch.Size = New System.Drawing.Size(369, 34)
         Me.txtSearch.TabIndex = 127
         '
-        'Form2
+        'TrainingSearchForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -68,7 +68,7 @@ Partial Class Form2
         Me.Controls.Add(Me.dgvem)
         Me.Controls.Add(Me.txtSearch)
         Me.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Name = "Form2"
+        Me.Name = "TrainingSearchForm"
         Me.Text = "ค้นหาพนักงาน"
         CType(Me.dgvem, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -2,12 +2,12 @@ Imports System
 Imports System.Data
 Imports System.Data.OleDb
 Namespace Homepage
-Public Class Form2
+Public Class TrainingSearchForm
     Dim dr As OleDb.OleDbDataReader
     Dim cmd As New OleDb.OleDbCommand
     Dim gSQL As String
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TrainingSearchForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         connectdatabase()
         SetGrid()
         Showdata()
