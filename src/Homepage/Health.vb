@@ -148,8 +148,8 @@ Public Class Health
     End Sub
 
     Private Sub hEno_KeyPress(sender As Object, e As KeyPressEventArgs) Handles hEno.KeyPress
-        ' Chr(13) is Enter, so the lookup runs only when Enter is pressed, not on every keystroke.
-        If e.KeyChar = Chr(13) Then
+        ' The lookup runs only when Enter is pressed, not on every keystroke.
+        If e.KeyChar = ControlChars.Cr Then
             gSQL = "Select * From Employeee Where Employee_ID = ?"
             With cmd
                 .CommandType = CommandType.Text

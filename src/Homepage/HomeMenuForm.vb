@@ -56,9 +56,9 @@ Public Class HomeMenuForm
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        ' 4 + 32 gives Yes/No buttons with a question icon. Only Yes ends the program. End stops
-        ' the process at once, so FormClosing handlers on other open forms never run.
-        If MsgBox("ต้องการปิดโปรแกรมใช่หรือไม่", 4 + 32) = MsgBoxResult.Yes Then
+        ' Only Yes ends the program. End stops the process at once, so FormClosing handlers on
+        ' other open forms never run.
+        If MsgBox("ต้องการปิดโปรแกรมใช่หรือไม่", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
             End
         End If
     End Sub

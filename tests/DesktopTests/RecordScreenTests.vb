@@ -232,10 +232,10 @@ Public Class RecordScreenTests
                 Assert.Equal("1", screen.hNo.Text)
 
                 screen.hEno.Text = "8"
-                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(Chr(13))})
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(ControlChars.Cr)})
                 Assert.Equal({"ไม่พบข้อมูลลูกค้า"}, Ui.Messages)
                 screen.hEno.Text = "7"
-                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(Chr(13))})
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.hEno, {New KeyPressEventArgs(ControlChars.Cr)})
                 Assert.Equal("สมศรี มีสุข", screen.hEname.Text)
 
                 screen.cboN.SelectedValue = "3"
