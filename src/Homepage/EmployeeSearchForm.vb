@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Namespace Homepage
 Public Class EmployeeSearchForm
     Dim dr As OleDbDataReader
-    Dim cmd As New System.Data.OleDb.OleDbCommand
+    Dim cmd As New OleDbCommand
     Dim gSQL As String
 
     Private Sub EmployeeSearchForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -79,8 +79,8 @@ Public Class EmployeeSearchForm
         ' A double-click on a column header arrives with row index -1.
         If e.RowIndex < 0 Then Exit Sub
         ' Cells 0 and 1 are Employee_ID and Employee_name, in SELECT order.
-        advance_payment.eno.Text = CStr(EmployeeGrid.Rows(e.RowIndex).Cells(0).Value)
-        advance_payment.ename.Text = CStr(EmployeeGrid.Rows(e.RowIndex).Cells(1).Value)
+        advance_payment.eno.Text = EmployeeGrid.Rows(e.RowIndex).Cells(0).Value
+        advance_payment.ename.Text = EmployeeGrid.Rows(e.RowIndex).Cells(1).Value
         Me.Close()
     End Sub
 

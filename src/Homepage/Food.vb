@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Namespace Homepage
 Public Class Food
     Dim dr As OleDbDataReader
-    Dim cmd As New OleDb.OleDbCommand
+    Dim cmd As New OleDbCommand
     Dim gSQL As String
     ''' <summary>
     ''' The database connection is opened first because the list fills and GetDocNo all use it.

@@ -76,8 +76,8 @@ Public Class FoodSearchForm
         If e.RowIndex >= 0 Then
             ' Cells(1) is Food_name and Cells(4) is Food_price, following the select list. The
             ' price sits at a different index than in the institution dialog.
-            addem.TextBox8.Text = CStr(dgvem.Rows(e.RowIndex).Cells(1).Value)
-            addem.TextBox3.Text = CStr(dgvem.Rows(e.RowIndex).Cells(4).Value)
+            addem.TextBox8.Text = dgvem.Rows(e.RowIndex).Cells(1).Value
+            addem.TextBox3.Text = dgvem.Rows(e.RowIndex).Cells(4).Value
             Me.Close()
         End If
 

@@ -79,8 +79,8 @@ Public Class InstitutionSearchForm
     Private Sub dgvem_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvem.CellMouseDoubleClick
         ' Row index -1 is the header row, so double-clicking a header is ignored.
         If e.RowIndex >= 0 Then
-            addem.TextBox6.Text = CStr(dgvem.Rows(e.RowIndex).Cells(1).Value)
-            addem.TextBox5.Text = CStr(dgvem.Rows(e.RowIndex).Cells(8).Value)
+            addem.TextBox6.Text = dgvem.Rows(e.RowIndex).Cells(1).Value
+            addem.TextBox5.Text = dgvem.Rows(e.RowIndex).Cells(8).Value
             Me.Close()
         End If
 

@@ -21,7 +21,7 @@ Public Class Leavee
 
     Private Sub fillcboTL()
         gSQL = "Select * From Type_leave"
-        Dim da As New OleDb.OleDbDataAdapter(gSQL, DatabaseModule.Connection)
+        Dim da As New OleDbDataAdapter(gSQL, DatabaseModule.Connection)
         Dim dt As New DataTable
         da.Fill(dt)
         With Me.LeaveTypeComboBox

@@ -1,10 +1,8 @@
-Imports System
-Imports System.Data
 Imports System.Data.OleDb
 Namespace Homepage
 Public Class TrainingSearchForm
-    Dim dr As OleDb.OleDbDataReader
-    Dim cmd As New OleDb.OleDbCommand
+    Dim dr As OleDbDataReader
+    Dim cmd As New OleDbCommand
     Dim gSQL As String
 
     Private Sub TrainingSearchForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -30,7 +28,7 @@ Public Class TrainingSearchForm
     End Sub
     Private Sub Showdata()
 
-        Dim c As New DataTable()
+        Dim dt As New DataTable()
         gSQL = "Select Employee_ID,Employee_name,TypeEm_ID From Employeee"
         With cmd
             .CommandType = CommandType.Text
@@ -38,8 +36,8 @@ Public Class TrainingSearchForm
             .Connection = Connection
             dr = .ExecuteReader
             If dr.HasRows Then
-                c.Load(dr)
-                dgvem.DataSource = c
+                dt.Load(dr)
+                dgvem.DataSource = dt
                 SetGrid()
             End If
             dr.Close()
@@ -47,7 +45,7 @@ Public Class TrainingSearchForm
     End Sub
 
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
-        Dim c As New DataTable()
+        Dim dt As New DataTable()
         gSQL = "Select Employee_ID,Employee_name,TypeEm_ID From Employeee Where Employee_name  Like ?"
 
         With cmd
@@ -63,11 +61,11 @@ Public Class TrainingSearchForm
 
             ' When nothing matches, the grid is bound to the empty table.
             If dr.HasRows Then
-                c.Load(dr)
-                dgvem.DataSource = c
+                dt.Load(dr)
+                dgvem.DataSource = dt
                 SetGrid()
             Else
-                dgvem.DataSource = c
+                dgvem.DataSource = dt
             End If
             dr.Close()
         End With

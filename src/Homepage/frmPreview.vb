@@ -2,7 +2,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Namespace Homepage
 Public Class frmPreview
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim crReportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
+        Dim crReportDocument As New ReportDocument()
         crReportDocument.Load("D:\Project\WindowsApp1\Homepage\CrystalReport2.rpt")
         ' The name must match the report's own parameter, and the typed text is passed unchanged.
         crReportDocument.SetParameterValue("lawww", TextBox1.Text)
