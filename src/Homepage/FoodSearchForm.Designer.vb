@@ -27,9 +27,9 @@ Partial Class FoodSearchForm
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.dgvem = New System.Windows.Forms.DataGridView()
+        Me.FoodGrid = New System.Windows.Forms.DataGridView()
         Me.txtSearch = New System.Windows.Forms.TextBox()
-        CType(Me.dgvem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FoodGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label1
@@ -43,9 +43,9 @@ Partial Class FoodSearchForm
         Me.Label1.TabIndex = 135
         Me.Label1.Text = "กรอกชื่อร้านอาหารที่ต้องการค้นหา"
         '
-        'dgvem
+        'FoodGrid
         '
-        Me.dgvem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.FoodGrid.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -53,8 +53,8 @@ Partial Class FoodSearchForm
         DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dgvem.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
-        Me.dgvem.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.FoodGrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.FoodGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -62,9 +62,9 @@ Partial Class FoodSearchForm
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dgvem.DefaultCellStyle = DataGridViewCellStyle2
-        Me.dgvem.Location = New System.Drawing.Point(55, 149)
-        Me.dgvem.Name = "dgvem"
+        Me.FoodGrid.DefaultCellStyle = DataGridViewCellStyle2
+        Me.FoodGrid.Location = New System.Drawing.Point(55, 149)
+        Me.FoodGrid.Name = "FoodGrid"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -72,10 +72,10 @@ Partial Class FoodSearchForm
         DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dgvem.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvem.ShowEditingIcon = False
-        Me.dgvem.Size = New System.Drawing.Size(1135, 378)
-        Me.dgvem.TabIndex = 134
+        Me.FoodGrid.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
+        Me.FoodGrid.ShowEditingIcon = False
+        Me.FoodGrid.Size = New System.Drawing.Size(1135, 378)
+        Me.FoodGrid.TabIndex = 134
         '
         'txtSearch
         '
@@ -91,17 +91,17 @@ Partial Class FoodSearchForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1241, 580)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.dgvem)
+        Me.Controls.Add(Me.FoodGrid)
         Me.Controls.Add(Me.txtSearch)
         Me.Name = "FoodSearchForm"
         Me.Text = "ค้นหาร้านอาหาร"
-        CType(Me.dgvem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FoodGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label1 As Label
-    Friend WithEvents dgvem As DataGridView
+    Friend WithEvents FoodGrid As DataGridView
     Friend WithEvents txtSearch As TextBox
 End Class
 End Namespace

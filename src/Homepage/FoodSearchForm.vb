@@ -16,18 +16,18 @@ Public Class FoodSearchForm
     Private Sub SetGrid()
         ' Columns exist only once a table has been bound with rows. Only the first eight of the
         ' twelve selected columns are touched here.
-        If dgvem.RowCount > 0 Then
+        If FoodGrid.RowCount > 0 Then
 
-            dgvem.Columns(0).HeaderText = ""
-            dgvem.Columns(1).HeaderText = ""
-            dgvem.Columns(1).Width = 150
-            dgvem.Columns(2).HeaderText = ""
-            dgvem.Columns(3).HeaderText = ""
-            dgvem.Columns(3).Width = 120
-            dgvem.Columns(4).HeaderText = ""
-            dgvem.Columns(5).HeaderText = ""
-            dgvem.Columns(6).HeaderText = ""
-            dgvem.Columns(7).HeaderText = ""
+            FoodGrid.Columns(0).HeaderText = ""
+            FoodGrid.Columns(1).HeaderText = ""
+            FoodGrid.Columns(1).Width = 150
+            FoodGrid.Columns(2).HeaderText = ""
+            FoodGrid.Columns(3).HeaderText = ""
+            FoodGrid.Columns(3).Width = 120
+            FoodGrid.Columns(4).HeaderText = ""
+            FoodGrid.Columns(5).HeaderText = ""
+            FoodGrid.Columns(6).HeaderText = ""
+            FoodGrid.Columns(7).HeaderText = ""
         End If
     End Sub
     Private Sub Showdata()
@@ -41,7 +41,7 @@ Public Class FoodSearchForm
             ' When nothing matches, the grid keeps whatever it showed before.
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvem.DataSource = dt
+                FoodGrid.DataSource = dt
                 Call SetGrid()
             End If
             dr.Close()
@@ -63,21 +63,21 @@ Public Class FoodSearchForm
             dr = .ExecuteReader
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvem.DataSource = dt
+                FoodGrid.DataSource = dt
                 Call SetGrid()
             Else
-                dgvem.DataSource = dt
+                FoodGrid.DataSource = dt
             End If
             dr.Close()
         End With
     End Sub
 
-    Private Sub dgvem_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvem.CellMouseDoubleClick
+    Private Sub FoodGrid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles FoodGrid.CellMouseDoubleClick
         If e.RowIndex >= 0 Then
             ' Cells(1) is Food_name and Cells(4) is Food_price, following the select list. The
             ' price sits at a different index than in the institution dialog.
-            addem.TextBox8.Text = dgvem.Rows(e.RowIndex).Cells(1).Value
-            addem.TextBox3.Text = dgvem.Rows(e.RowIndex).Cells(4).Value
+            addem.TextBox8.Text = FoodGrid.Rows(e.RowIndex).Cells(1).Value
+            addem.TextBox3.Text = FoodGrid.Rows(e.RowIndex).Cells(4).Value
             Me.Close()
         End If
 

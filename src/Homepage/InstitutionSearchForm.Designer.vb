@@ -27,9 +27,9 @@ Partial Class InstitutionSearchForm
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.dgvem = New System.Windows.Forms.DataGridView()
+        Me.InstitutionGrid = New System.Windows.Forms.DataGridView()
         Me.txtSearch = New System.Windows.Forms.TextBox()
-        CType(Me.dgvem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.InstitutionGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label1
@@ -43,9 +43,9 @@ Partial Class InstitutionSearchForm
         Me.Label1.TabIndex = 129
         Me.Label1.Text = "กรอกชื่อหน่วยงานที่ต้องการค้นหา"
         '
-        'dgvem
+        'InstitutionGrid
         '
-        Me.dgvem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.InstitutionGrid.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -53,8 +53,8 @@ Partial Class InstitutionSearchForm
         DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dgvem.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
-        Me.dgvem.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.InstitutionGrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.InstitutionGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -62,9 +62,9 @@ Partial Class InstitutionSearchForm
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dgvem.DefaultCellStyle = DataGridViewCellStyle2
-        Me.dgvem.Location = New System.Drawing.Point(81, 152)
-        Me.dgvem.Name = "dgvem"
+        Me.InstitutionGrid.DefaultCellStyle = DataGridViewCellStyle2
+        Me.InstitutionGrid.Location = New System.Drawing.Point(81, 152)
+        Me.InstitutionGrid.Name = "InstitutionGrid"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
@@ -72,10 +72,10 @@ Partial Class InstitutionSearchForm
         DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dgvem.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
-        Me.dgvem.ShowEditingIcon = False
-        Me.dgvem.Size = New System.Drawing.Size(1171, 345)
-        Me.dgvem.TabIndex = 128
+        Me.InstitutionGrid.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
+        Me.InstitutionGrid.ShowEditingIcon = False
+        Me.InstitutionGrid.Size = New System.Drawing.Size(1171, 345)
+        Me.InstitutionGrid.TabIndex = 128
         '
         'txtSearch
         '
@@ -91,17 +91,17 @@ Partial Class InstitutionSearchForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1302, 584)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.dgvem)
+        Me.Controls.Add(Me.InstitutionGrid)
         Me.Controls.Add(Me.txtSearch)
         Me.Name = "InstitutionSearchForm"
         Me.Text = "ค้นหาข้อมูลหน่วยงาน"
-        CType(Me.dgvem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.InstitutionGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label1 As Label
-    Friend WithEvents dgvem As DataGridView
+    Friend WithEvents InstitutionGrid As DataGridView
     Friend WithEvents txtSearch As TextBox
 End Class
 End Namespace

@@ -16,20 +16,20 @@ Public Class InstitutionSearchForm
     Private Sub SetGrid()
         ' Columns exist only after a table has been bound. This check keeps the index lookups from
         ' running on an empty grid, so the call during Load does nothing.
-        If dgvem.RowCount > 0 Then
+        If InstitutionGrid.RowCount > 0 Then
             ' Column indexes follow the order of the select list. Index 8 is Ins_price, which the
             ' double-click handler also reads.
-            dgvem.Columns(0).HeaderText = "รหัสหน่วยงาน"
-            dgvem.Columns(1).HeaderText = "ชื่อหน่วยงาน"
-            dgvem.Columns(1).Width = 150
-            dgvem.Columns(2).HeaderText = "จังหวัดหน่วยงาน"
-            dgvem.Columns(3).HeaderText = "เบอร์โทรศัพท์หน่วยงาน"
-            dgvem.Columns(3).Width = 120
-            dgvem.Columns(4).HeaderText = "อีเมล์หน่วยงาน"
-            dgvem.Columns(5).HeaderText = "ที่อยู่หน่วยงาน"
-            dgvem.Columns(6).HeaderText = "ชื่อผู้ติดต่อ"
-            dgvem.Columns(7).HeaderText = "ตำแหน่งผู้ติดต่อ"
-            dgvem.Columns(8).HeaderText = "ราคา"
+            InstitutionGrid.Columns(0).HeaderText = "รหัสหน่วยงาน"
+            InstitutionGrid.Columns(1).HeaderText = "ชื่อหน่วยงาน"
+            InstitutionGrid.Columns(1).Width = 150
+            InstitutionGrid.Columns(2).HeaderText = "จังหวัดหน่วยงาน"
+            InstitutionGrid.Columns(3).HeaderText = "เบอร์โทรศัพท์หน่วยงาน"
+            InstitutionGrid.Columns(3).Width = 120
+            InstitutionGrid.Columns(4).HeaderText = "อีเมล์หน่วยงาน"
+            InstitutionGrid.Columns(5).HeaderText = "ที่อยู่หน่วยงาน"
+            InstitutionGrid.Columns(6).HeaderText = "ชื่อผู้ติดต่อ"
+            InstitutionGrid.Columns(7).HeaderText = "ตำแหน่งผู้ติดต่อ"
+            InstitutionGrid.Columns(8).HeaderText = "ราคา"
         End If
     End Sub
     Private Sub Showdata()
@@ -44,7 +44,7 @@ Public Class InstitutionSearchForm
             ' screen.
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvem.DataSource = dt
+                InstitutionGrid.DataSource = dt
                 Call SetGrid()
             End If
             dr.Close()
@@ -67,20 +67,20 @@ Public Class InstitutionSearchForm
             dr = .ExecuteReader
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvem.DataSource = dt
+                InstitutionGrid.DataSource = dt
                 Call SetGrid()
             Else
-                dgvem.DataSource = dt
+                InstitutionGrid.DataSource = dt
             End If
             dr.Close()
         End With
     End Sub
 
-    Private Sub dgvem_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvem.CellMouseDoubleClick
+    Private Sub InstitutionGrid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles InstitutionGrid.CellMouseDoubleClick
         ' Row index -1 is the header row, so double-clicking a header is ignored.
         If e.RowIndex >= 0 Then
-            addem.TextBox6.Text = dgvem.Rows(e.RowIndex).Cells(1).Value
-            addem.TextBox5.Text = dgvem.Rows(e.RowIndex).Cells(8).Value
+            addem.TextBox6.Text = InstitutionGrid.Rows(e.RowIndex).Cells(1).Value
+            addem.TextBox5.Text = InstitutionGrid.Rows(e.RowIndex).Cells(8).Value
             Me.Close()
         End If
 

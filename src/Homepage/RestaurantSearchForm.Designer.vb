@@ -24,24 +24,24 @@ Partial Class RestaurantSearchForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.dgvProducts = New System.Windows.Forms.DataGridView()
+        Me.FoodGrid = New System.Windows.Forms.DataGridView()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtSearch = New System.Windows.Forms.TextBox()
-        CType(Me.dgvProducts, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FoodGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'dgvProducts
+        'FoodGrid
         '
-        Me.dgvProducts.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgvProducts.Location = New System.Drawing.Point(48, 93)
-        Me.dgvProducts.Name = "dgvProducts"
-        Me.dgvProducts.ShowEditingIcon = False
-        Me.dgvProducts.Size = New System.Drawing.Size(1169, 439)
-        Me.dgvProducts.TabIndex = 3
+        Me.FoodGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.FoodGrid.Location = New System.Drawing.Point(48, 93)
+        Me.FoodGrid.Name = "FoodGrid"
+        Me.FoodGrid.ShowEditingIcon = False
+        Me.FoodGrid.Size = New System.Drawing.Size(1169, 439)
+        Me.FoodGrid.TabIndex = 3
         '
         'Label1
         '
@@ -69,17 +69,17 @@ Partial Class RestaurantSearchForm
         Me.ClientSize = New System.Drawing.Size(1270, 609)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtSearch)
-        Me.Controls.Add(Me.dgvProducts)
+        Me.Controls.Add(Me.FoodGrid)
         Me.Name = "RestaurantSearchForm"
         Me.Text = "ค้นหาร้านอาหาร"
-        CType(Me.dgvProducts, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FoodGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
-    Friend WithEvents dgvProducts As DataGridView
+    Friend WithEvents FoodGrid As DataGridView
     Friend WithEvents Label1 As Label
     Friend WithEvents txtSearch As TextBox
 End Class

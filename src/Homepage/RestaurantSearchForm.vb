@@ -26,31 +26,31 @@ Public Class RestaurantSearchForm
             ' When nothing matches, the grid is bound to the empty table.
             If dr.HasRows Then
                 dt.Load(dr)
-                dgvProducts.DataSource = dt
+                FoodGrid.DataSource = dt
             Else
-                dgvProducts.DataSource = dt
+                FoodGrid.DataSource = dt
             End If
             dr.Close()
         End With
     End Sub
 
-    Private Sub dgvProducts_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvProducts.CellMouseDoubleClick
+    Private Sub FoodGrid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles FoodGrid.CellMouseDoubleClick
         ' Header clicks give RowIndex -1.
         If e.RowIndex >= 0 Then
             ' Cell indexes follow the column order of select *, so changing Foods_Train columns
             ' shifts these fields.
-            Food.foodNo.Text = dgvProducts.Rows(e.RowIndex).Cells(0).Value
-            Food.foodname.Text = dgvProducts.Rows(e.RowIndex).Cells(1).Value
-            Food.cboTR.SelectedValue = dgvProducts.Rows(e.RowIndex).Cells(2).Value
-            Food.cboTF.SelectedValue = dgvProducts.Rows(e.RowIndex).Cells(3).Value
-            Food.foodprice.Text = dgvProducts.Rows(e.RowIndex).Cells(4).Value
-            Food.foodCT.Text = dgvProducts.Rows(e.RowIndex).Cells(5).Value
-            Food.foodamper.Text = dgvProducts.Rows(e.RowIndex).Cells(6).Value
-            Food.foodad.Text = dgvProducts.Rows(e.RowIndex).Cells(7).Value
-            Food.foodtel.Text = dgvProducts.Rows(e.RowIndex).Cells(8).Value
-            Food.foodemail.Text = dgvProducts.Rows(e.RowIndex).Cells(9).Value
-            Food.foodcont.Text = dgvProducts.Rows(e.RowIndex).Cells(10).Value
-            Food.foodcontt.Text = dgvProducts.Rows(e.RowIndex).Cells(11).Value
+            Food.foodNo.Text = FoodGrid.Rows(e.RowIndex).Cells(0).Value
+            Food.foodname.Text = FoodGrid.Rows(e.RowIndex).Cells(1).Value
+            Food.cboTR.SelectedValue = FoodGrid.Rows(e.RowIndex).Cells(2).Value
+            Food.cboTF.SelectedValue = FoodGrid.Rows(e.RowIndex).Cells(3).Value
+            Food.foodprice.Text = FoodGrid.Rows(e.RowIndex).Cells(4).Value
+            Food.foodCT.Text = FoodGrid.Rows(e.RowIndex).Cells(5).Value
+            Food.foodamper.Text = FoodGrid.Rows(e.RowIndex).Cells(6).Value
+            Food.foodad.Text = FoodGrid.Rows(e.RowIndex).Cells(7).Value
+            Food.foodtel.Text = FoodGrid.Rows(e.RowIndex).Cells(8).Value
+            Food.foodemail.Text = FoodGrid.Rows(e.RowIndex).Cells(9).Value
+            Food.foodcont.Text = FoodGrid.Rows(e.RowIndex).Cells(10).Value
+            Food.foodcontt.Text = FoodGrid.Rows(e.RowIndex).Cells(11).Value
             Me.Close()
         End If
     End Sub

@@ -172,11 +172,11 @@ Public Class RecordScreenTests
                 Ui.Click(screen.Button1)
                 Dim search = My.MyProject.Forms.RestaurantSearchForm
                 search.txtSearch.Text = "ริมน้ำ"
-                Assert.Equal({"1"}, Screens.Column(search.dgvProducts, 0))
+                Assert.Equal({"1"}, Screens.Column(search.FoodGrid, 0))
                 search.txtSearch.Text = "ไม่มีร้านนี้"
-                Assert.Empty(Screens.Column(search.dgvProducts, 0))
+                Assert.Empty(Screens.Column(search.FoodGrid, 0))
                 search.txtSearch.Text = "ริมน้ำ"
-                Screens.DoubleClickRow(search.dgvProducts, 0)
+                Screens.DoubleClickRow(search.FoodGrid, 0)
                 Screens.AssertNames(boxes.Where(Function(b) b IsNot screen.foodname).ToList())
                 Assert.Equal({"ครัวริมน้ำ", "1", "2", "3"}, {screen.foodname.Text, screen.foodNo.Text, screen.cboTR.SelectedValue, screen.cboTF.SelectedValue})
 
