@@ -10,7 +10,7 @@ namespace HomePage.Components
     /// </summary>
     public class _Imports : ComponentBase
     {
-        protected override void BuildRenderTree(RenderTreeBuilder __builder)
+        protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
         }
 

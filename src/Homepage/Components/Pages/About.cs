@@ -124,14 +124,14 @@ namespace HomePage.Components.Pages
         /// The whole page is two constant markup frames, so later renders produce no diff. Nothing
         /// here depends on parameters or state.
         /// </summary>
-        protected override void BuildRenderTree(RenderTreeBuilder __builder)
+        protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
             // Sequence numbers must stay fixed and ascending in source order, because Blazor
             // matches frames between renders by them.
-            __builder.AddMarkupContent(0, AboutMarkup);
+            builder.AddMarkupContent(0, AboutMarkup);
             // The style comes after the markup, but as a style element its rules still apply to
             // the elements above it.
-            __builder.AddMarkupContent(1, AboutStyle);
+            builder.AddMarkupContent(1, AboutStyle);
         }
 
         /// <summary>

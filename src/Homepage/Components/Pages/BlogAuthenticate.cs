@@ -11,7 +11,7 @@ namespace HomePage.Components.Pages
     /// </summary>
     public class BlogAuthenticate : ComponentBase
     {
-        protected override void BuildRenderTree(RenderTreeBuilder __builder)
+        protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
         }
 

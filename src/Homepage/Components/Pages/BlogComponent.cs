@@ -14,57 +14,57 @@ namespace HomePage.Components.Pages
         private const string ArrowForwardIcon =
             "<path d=\"M0 0h24v24H0z\" fill=\"none\"/><path d=\"M12 4l-1.41 1.41L16.17 11H4v2h12.17l-5.58 5.59L12 20l8-8z\"/>";
 
-        protected override void BuildRenderTree(RenderTreeBuilder __builder)
+        protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
-            __builder.OpenElement(0, "article");
-            __builder.AddAttribute(1, "class", "group relative bg-white rounded-2xl overflow-hidden border border-neutral-100 hover:border-neutral-200 transition-all duration-300");
+            builder.OpenElement(0, "article");
+            builder.AddAttribute(1, "class", "group relative bg-white rounded-2xl overflow-hidden border border-neutral-100 hover:border-neutral-200 transition-all duration-300");
 
-            __builder.OpenElement(2, "div");
-            __builder.AddAttribute(3, "class", "aspect-video overflow-hidden");
-            __builder.OpenElement(4, "img");
+            builder.OpenElement(2, "div");
+            builder.AddAttribute(3, "class", "aspect-video overflow-hidden");
+            builder.OpenElement(4, "img");
             // Image is a file name under /blogimages. For example, "post1.jpg" gives
             // "/blogimages/post1.jpg".
-            __builder.AddAttribute(5, "src", "/blogimages/" + _Post.Image);
-            __builder.AddAttribute(6, "alt", _Post.Heading);
-            __builder.AddAttribute(7, "class", "w-full h-full object-cover transform group-hover:scale-105 transition-transform duration-500 ease-out");
-            __builder.CloseElement();
-            __builder.CloseElement();
-            __builder.AddMarkupContent(8, "\r\n\r\n    ");
+            builder.AddAttribute(5, "src", "/blogimages/" + _Post.Image);
+            builder.AddAttribute(6, "alt", _Post.Heading);
+            builder.AddAttribute(7, "class", "w-full h-full object-cover transform group-hover:scale-105 transition-transform duration-500 ease-out");
+            builder.CloseElement();
+            builder.CloseElement();
+            builder.AddMarkupContent(8, "\r\n\r\n    ");
 
-            __builder.OpenElement(9, "div");
-            __builder.AddAttribute(10, "class", "p-8");
+            builder.OpenElement(9, "div");
+            builder.AddAttribute(10, "class", "p-8");
 
-            __builder.OpenElement(11, "h3");
-            __builder.AddAttribute(12, "class", "text-xl font-medium text-neutral-900 group-hover:text-neutral-700 transition-colors duration-200 mb-3");
+            builder.OpenElement(11, "h3");
+            builder.AddAttribute(12, "class", "text-xl font-medium text-neutral-900 group-hover:text-neutral-700 transition-colors duration-200 mb-3");
             // AddContent encodes the text, so the heading and summary display literally even if
             // they contain markup.
-            __builder.AddContent(13, _Post.Heading);
-            __builder.CloseElement();
-            __builder.AddMarkupContent(14, "\r\n\r\n        ");
+            builder.AddContent(13, _Post.Heading);
+            builder.CloseElement();
+            builder.AddMarkupContent(14, "\r\n\r\n        ");
 
-            __builder.OpenElement(15, "p");
+            builder.OpenElement(15, "p");
             // line-clamp-2 cuts the summary off visually after two lines, but the full text stays
             // in the page.
-            __builder.AddAttribute(16, "class", "text-neutral-600 text-sm line-clamp-2 mb-6");
-            __builder.AddContent(17, _Post.SubHeading);
-            __builder.CloseElement();
-            __builder.AddMarkupContent(18, "\r\n\r\n        ");
+            builder.AddAttribute(16, "class", "text-neutral-600 text-sm line-clamp-2 mb-6");
+            builder.AddContent(17, _Post.SubHeading);
+            builder.CloseElement();
+            builder.AddMarkupContent(18, "\r\n\r\n        ");
 
-            __builder.OpenComponent<MudButton>(19);
+            builder.OpenComponent<MudButton>(19);
             // Links by post Id. For example, Id 12 gives "/blogdetails/12".
-            __builder.AddComponentParameter(20, "Href", $"/blogdetails/{_Post.Id}");
-            __builder.AddComponentParameter(21, "Variant", Variant.Outlined);
-            __builder.AddComponentParameter(22, "Color", Color.Primary);
-            __builder.AddComponentParameter(23, "StartIcon", ArrowForwardIcon);
-            __builder.AddComponentParameter(24, "Size", Size.Large);
-            __builder.AddAttribute(25, "ChildContent", (RenderFragment)(childBuilder =>
+            builder.AddComponentParameter(20, "Href", $"/blogdetails/{_Post.Id}");
+            builder.AddComponentParameter(21, "Variant", Variant.Outlined);
+            builder.AddComponentParameter(22, "Color", Color.Primary);
+            builder.AddComponentParameter(23, "StartIcon", ArrowForwardIcon);
+            builder.AddComponentParameter(24, "Size", Size.Large);
+            builder.AddAttribute(25, "ChildContent", (RenderFragment)(childBuilder =>
             {
                 childBuilder.AddMarkupContent(26, "\r\n            Read More\r\n        ");
             }));
-            __builder.CloseComponent();
+            builder.CloseComponent();
 
-            __builder.CloseElement();
-            __builder.CloseElement();
+            builder.CloseElement();
+            builder.CloseElement();
         }
 
         [Inject]
