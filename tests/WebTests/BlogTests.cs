@@ -84,9 +84,9 @@ public class BlogTests(Site site) : IClassFixture<Site>, IAsyncLifetime
         Assert.DoesNotContain("Next Blog", missing);
     }
 
-    private IRenderedComponent<BlogCreate_2> FillBlogCreate(string password)
+    private IRenderedComponent<BlogCreateUpload> FillBlogCreate(string password)
     {
-        var form = page.Render<BlogCreate_2>();
+        var form = page.Render<BlogCreateUpload>();
         var boxes = form.FindAll("input:not([type=file]), textarea");
         boxes[0].Change("Uploaded post");
         boxes[1].Change("With a picture");
