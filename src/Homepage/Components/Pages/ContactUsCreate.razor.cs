@@ -46,7 +46,7 @@ namespace HomePage.Components.Pages
                     + "<br>Date to contact: " + DateToContact?.Trim() + "<br>Reason for contact: " + ContactReason?.Trim()
                     + "<br>How they heard about us: " + OtherDescription?.Trim()
             };
-            await _contactUsService.SendContectUsEmail(model);
+            await _contactUsService.SendContactUsEmail(model);
             _snackbar.Add("Contact details have been sent to Brightwater Studio Office", Severity.Success);
             await Task.Delay(5000);
             _navigationManager.NavigateTo("/", true);
