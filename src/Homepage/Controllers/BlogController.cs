@@ -16,7 +16,6 @@ namespace HomePage.Controllers
             _IBlogRepository = iblogrepository;
         }
 
-        //<First BlogIndex>
         [HttpGet]
         public async Task<ActionResult> BlogIndex()
         {
@@ -24,7 +23,6 @@ namespace HomePage.Controllers
             return Ok(Blog);
         }
 
-        //<Second BlogDetails>
         [HttpGet("{id}")]
         public async Task<ActionResult> BlogDetails(int id)
         {
@@ -45,8 +43,8 @@ namespace HomePage.Controllers
         [HttpGet]
         public async Task<ActionResult> GetNextBlogId()
         {
-            string bolgId = await _IBlogRepository.GetNextBlogId();
-            return Ok(bolgId);
+            string blogId = await _IBlogRepository.GetNextBlogId();
+            return Ok(blogId);
         }
 
         [HttpGet("{password}")]

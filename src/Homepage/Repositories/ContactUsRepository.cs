@@ -6,8 +6,7 @@ namespace HomePage.Repositories
     {
         public ContactUs ContactUsCreate(ContactUs _ContactUs)
         {
-            var  inserted = _ContactUs;
-            return inserted;
+            return _ContactUs;
         }
     }
 }

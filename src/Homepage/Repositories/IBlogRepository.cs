@@ -6,7 +6,6 @@ namespace HomePage.Repositories
     {
         Task<List<Blog>> BlogIndex();
 
-        //<Second BlogDetails>
         Task<Blog?> BlogDetails(int id);
         Task<string> GetNextBlogId();
         void BlogCreate(Blog blogPost);

@@ -22,7 +22,6 @@ namespace HomePage.Services
             return Blog ?? new List<Blog>();
         }
 
-        //<Second BlogDetails>
         public async Task<Blog> BlogDetails(int id)
         {
             var Blog = await _HttpClient.GetFromJsonAsync<Blog>($"api/blog/blogdetails/{id}");

@@ -16,7 +16,7 @@ namespace HomePage.Services
             _HttpClient = _IHttpClientFactory.CreateClient("ApiClient");
         }
 
-        public async Task<ReceiverEmail?> SendContectUsEmail (ReceiverEmail _ReceiverEmail)
+        public async Task<ReceiverEmail?> SendContactUsEmail (ReceiverEmail _ReceiverEmail)
         {
             ReceiverEmail? ReceiverEmailResult = await _HttpClient.PostJsonAsync<ReceiverEmail>($"api/email", _ReceiverEmail);
             return ReceiverEmailResult;

@@ -6,7 +6,6 @@ namespace HomePage.Services
     {
         Task<IEnumerable<Blog>> BlogIndex();
 
-        //<Second BlogDetails>
         Task<Blog> BlogDetails(int id);
         Task<Blog?> BlogCreate(Blog _Blog);
         Task<string> GetNextBlogId();

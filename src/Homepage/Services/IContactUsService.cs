@@ -4,7 +4,7 @@ namespace HomePage.Services
 {
     public interface IContactUsService
     {
-        Task<ReceiverEmail?> SendContectUsEmail (ReceiverEmail _ReceiverEmail);
+        Task<ReceiverEmail?> SendContactUsEmail (ReceiverEmail _ReceiverEmail);
         Task<HttpResponseMessage> ValidateEmailOtp(ContactUs _ContactUs);
     }
 }
