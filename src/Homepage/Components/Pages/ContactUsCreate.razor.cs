@@ -27,8 +27,7 @@ namespace HomePage.Components.Pages
         public bool IsDateToContactSent = false;
         protected override void OnInitialized()
         {
-            DateTime dateToday = DateTime.Today;
-            DateToContactSent = dateToday;
+            DateToContactSent = DateTime.Today;
         }
         private async Task SaveContactUsAsync()
         {
